@@ -29,7 +29,7 @@ Partial Public Class FormMain
 
     Private Delegate Sub MsgDisconnectedDelegate()
 
-    Private Sub FormMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         ' Static keeps its value across activations, so local focus is given only the first time.
         Static justLoaded As Boolean = True
 
@@ -49,7 +49,7 @@ Partial Public Class FormMain
         End Try
     End Sub
 
-    Private Sub FormMain_Resize(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormMain_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
 
         ' -1 marks the first resize; the ratio is left alone but the size is still recorded below.
         If m_oldw = -1 Then
@@ -157,7 +157,7 @@ Partial Public Class FormMain
 
     Public Sub OpenHelp(ByVal topic As Int32)
         ' The help file name comes from resources and is looked for next to the executable.
-        m_help.WinHelpA(Me.Handle, System.IO.Path.GetDirectoryName(Application.ExecutablePath) & "\" & ResMan.GetString("HELPFILE"), topic)
+        m_help.WinHelpA(Me.Handle, System.IO.Path.GetDirectoryName(Application.ExecutablePath) & System.IO.Path.DirectorySeparatorChar & ResMan.GetString("HELPFILE"), topic)
 
     End Sub
 

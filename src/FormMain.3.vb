@@ -87,7 +87,7 @@ Partial Public Class FormMain
 
         Try
             fileNum = FreeFile()
-            FileOpen(fileNum, Application.StartupPath & "\FTPSiteManager.INI", OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
+            FileOpen(fileNum, Application.StartupPath & System.IO.Path.DirectorySeparatorChar & "FTPSiteManager.INI", OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
             Input(fileNum, line)
             Input(fileNum, line)
             ' Mid is 1-based, so the first five characters of the second value are dropped;

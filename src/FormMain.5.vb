@@ -214,7 +214,7 @@ Partial Public Class FormMain
         ' The desktop view merges the user desktop with the all-users desktop. If the registry
         ' lookup fails, only the user desktop is listed.
         If path = "<DESKTOP>" Then
-            GetLocalFiles(colFiles, Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory) & "\", False)
+            GetLocalFiles(colFiles, Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory) & System.IO.Path.DirectorySeparatorChar, False)
             Try
                 Dim MyRegKey As RegistryKey
                 Dim commondesktop As String
@@ -226,7 +226,7 @@ Partial Public Class FormMain
             Catch
             End Try
         Else
-            ' path must end in "\" because names are appended directly, e.g. "C:\data\" & "a.txt".
+            ' path must end in the separator because names are appended directly, e.g. "C:\data\" & "a.txt".
             ' Dir keeps one search state, so no other Dir search may start inside this loop.
             filename = Dir(path & "*.*", FileAttribute.Directory + FileAttribute.Normal + FileAttribute.Hidden)
             Do While filename <> ""
@@ -245,8 +245,8 @@ Partial Public Class FormMain
                     de.lSize = 0
                     ' Folders show their creation time. Files show the date from FileDateTime.
                     de.sDate = Format(dirInfo.CreationTime, "yyyy-MM-dd HH:mm:ss")
-                    ' Directory paths end in "\", matching the form used for path above.
-                    de.fullpath = de.fullpath & "\"
+                    ' Directory paths end in the separator, matching the form used for path above.
+                    de.fullpath = de.fullpath & System.IO.Path.DirectorySeparatorChar
                     dirInfo = Nothing
                 Else
                     de.dType = DirEntryType.DET_FILE
@@ -262,7 +262,7 @@ Partial Public Class FormMain
     Public Sub InitBitmaps()
         ' Images already present means this has run before, so later calls return early.
         If imgIconsSmall.Images.Count > 0 Then Return
-        Dim hbitmap As Integer
+        Dim hbitmap As Long
         imgIconsSmall.ColorDepth = ColorDepth.Depth32Bit
         imgIconsSmall.ImageSize = New Size(16, 16)
         imgIconsSmall.TransparentColor = Color.FromArgb(255, 255, 255)
@@ -322,7 +322,7 @@ Partial Public Class FormMain
 
     End Sub
     Private Function GetLocalBitmap(ByVal de As DirEntry, ByRef displayName As String, ByVal remote As Boolean) As Integer
-        Dim hbitmap As Integer
+        Dim hbitmap As Long
 
         Dim path As String
         Dim fileInfo As System.IO.FileInfo
@@ -464,7 +464,7 @@ CONSTRUCTREGULARCOLLECTION:
                 de = XX
                 de.dType = DirEntryType.DET_MY_DOCUMENTS
                 de.filename = permanentDisplayNames(1)
-                de.fullpath = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\"
+                de.fullpath = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & System.IO.Path.DirectorySeparatorChar
                 de.lSize = 0
                 upfolder = New System.IO.DirectoryInfo(de.fullpath)
                 de.sDate = Format(upfolder.CreationTime, "yyyy-MM-dd HH:mm:ss")
@@ -527,7 +527,7 @@ CONSTRUCTREGULARCOLLECTION:
             ' FileDateTime throw for a missing path.
             If System.IO.Directory.Exists(filenames(i)) Then
                 de.dType = DirEntryType.DET_DIRECTORY
-                de.fullpath = filenames(i) & "\"
+                de.fullpath = filenames(i) & System.IO.Path.DirectorySeparatorChar
                 de.lSize = 0
                 Dim fileinfo As System.IO.DirectoryInfo
                 fileinfo = New System.IO.DirectoryInfo(filenames(i))

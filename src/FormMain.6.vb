@@ -106,7 +106,7 @@ Partial Public Class FormMain
         ' The names below are appended to thePath with no separator, so it must end with a
         ' backslash. "<DESKTOP>" is mapped to the real desktop folder.
         If LmSystemCombo1.CurrentDir = "<DESKTOP>" Then
-            thePath = System.Environment.GetFolderPath(System.Environment.SpecialFolder.DesktopDirectory) & "\"
+            thePath = System.Environment.GetFolderPath(System.Environment.SpecialFolder.DesktopDirectory) & Path.DirectorySeparatorChar
         Else
             thePath = LmSystemCombo1.CurrentDir
         End If
@@ -143,7 +143,7 @@ Partial Public Class FormMain
             .dType = DirEntryType.DET_DIRECTORY
             .filename = newFolder
             ' Directory entries keep a trailing backslash in fullpath.
-            .fullpath = thePath & newFolder & "\"
+            .fullpath = thePath & newFolder & Path.DirectorySeparatorChar
             .lSize = 0
             .sDate = lvwLocalItem.SubItems(3).Text
         End With
@@ -344,7 +344,7 @@ restart:
                 Try
                     ' Dir throws when the drive is not ready. The user is told and the current
                     ' folder stays unchanged.
-                    Dir(DriveDirectory(Asc(drive.ToUpper) - 65))
+                    If drive <> System.IO.Path.DirectorySeparatorChar Then Dir(DriveDirectory(Asc(drive.ToUpper) - 65))
                 Catch
                     MsgBox(drive & ":\ " & ResMan.GetString("DriveNotReady") & vbNewLine & vbNewLine & ResMan.GetString("RemovableMedia") & vbNewLine & ResMan.GetString("NetworkDrive"), MsgBoxStyle.OkOnly Or MsgBoxStyle.Exclamation, "")
                     Exit Sub
@@ -621,8 +621,4 @@ restart:
             Return LMFTP_SELECTION_TYPE.NONE
         End If
     End Function
-
-#Region "FTP Operation In Progress"
-    Private Property FtpOperationInProgress As Boolean
-#End Region
 End Class

@@ -18,8 +18,8 @@ Partial Public Class FormMain
     Private Sub CheckControlContext()
         Dim bConnected As Boolean
         Dim bOperationInProgress As Boolean
-        Dim iLocalSelected As LocalSelectedEntry
-        Dim iRemoteSelected As RemoteSelectedEntry
+        Dim iLocalSelected As LMFTP_SELECTION_TYPE
+        Dim iRemoteSelected As LMFTP_SELECTION_TYPE
         Dim bRequired As Boolean = True
 
         ' A connection object that no longer reports as connected is treated as dropped by the
@@ -68,19 +68,19 @@ Partial Public Class FormMain
 
         ' "<MY.COMPUTER>" is a pseudo-directory with no file system path, so file commands that
         ' need a real local folder are disabled there.
-        mnuLocalUpload.Enabled = LmSystemCombo1.CurrentDir <> "<MY.COMPUTER>" And bConnected And Not bOperationInProgress And iLocalSelected <> LocalSelectedEntry.NOTHING
+        mnuLocalUpload.Enabled = LmSystemCombo1.CurrentDir <> "<MY.COMPUTER>" And bConnected And Not bOperationInProgress And iLocalSelected <> LMFTP_SELECTION_TYPE.NONE
         mnuLocalRefresh.Enabled = True
-        mnuLocalDelete.Enabled = LmSystemCombo1.CurrentDir <> "<MY.COMPUTER>" And iLocalSelected <> LocalSelectedEntry.NOTHING
-        mnuLocalRename.Enabled = LmSystemCombo1.CurrentDir <> "<MY.COMPUTER>" And iLocalSelected = LocalSelectedEntry.ONE_DIR Or iLocalSelected = LocalSelectedEntry.ONE_FILE
-        mnuLocalOpen.Enabled = iLocalSelected <> LocalSelectedEntry.NOTHING And iLocalSelected <> LocalSelectedEntry.MULTIPLE
+        mnuLocalDelete.Enabled = LmSystemCombo1.CurrentDir <> "<MY.COMPUTER>" And iLocalSelected <> LMFTP_SELECTION_TYPE.NONE
+        mnuLocalRename.Enabled = LmSystemCombo1.CurrentDir <> "<MY.COMPUTER>" And iLocalSelected = LMFTP_SELECTION_TYPE.SINGLE_DIR Or iLocalSelected = LMFTP_SELECTION_TYPE.SINGLE_FILE
+        mnuLocalOpen.Enabled = iLocalSelected <> LMFTP_SELECTION_TYPE.NONE And iLocalSelected < LMFTP_SELECTION_TYPE.MULTIPLE_FILE
         mnuLocalMkdir.Enabled = LmSystemCombo1.CurrentDir <> "<MY.COMPUTER>"
 
         ' A download also needs a real local folder as its target.
-        mnuRemoteDownload.Enabled = LmSystemCombo1.CurrentDir <> "<MY.COMPUTER>" And bConnected And Not bOperationInProgress And iRemoteSelected <> RemoteSelectedEntry.NOTHING
+        mnuRemoteDownload.Enabled = LmSystemCombo1.CurrentDir <> "<MY.COMPUTER>" And bConnected And Not bOperationInProgress And iRemoteSelected <> LMFTP_SELECTION_TYPE.NONE
         mnuRemoteSelectAll.Enabled = bConnected And Not bOperationInProgress
         mnuRemoteRefresh.Enabled = bConnected And Not bOperationInProgress
-        mnuRemoteDelete.Enabled = bConnected And iRemoteSelected <> RemoteSelectedEntry.NOTHING And Not bOperationInProgress
-        mnuRemoteRename.Enabled = bConnected And iRemoteSelected = RemoteSelectedEntry.ONE_DIR Or iRemoteSelected = RemoteSelectedEntry.ONE_FILE And Not bOperationInProgress
+        mnuRemoteDelete.Enabled = bConnected And iRemoteSelected <> LMFTP_SELECTION_TYPE.NONE And Not bOperationInProgress
+        mnuRemoteRename.Enabled = bConnected And iRemoteSelected = LMFTP_SELECTION_TYPE.SINGLE_DIR Or iRemoteSelected = LMFTP_SELECTION_TYPE.SINGLE_FILE And Not bOperationInProgress
         mnuRemoteMkdir.Enabled = bConnected And Not bOperationInProgress
         ' Deleting older files follows the same rules as deleting.
         mnuRemoteDeleteOlder.Enabled = mnuRemoteDelete.Enabled
@@ -126,7 +126,7 @@ Partial Public Class FormMain
         butRemoteMkdirXP.Enabled = mnuRemoteMkdir.Enabled
         butRemoteRefreshXP.Enabled = mnuRemoteRefresh.Enabled
         butRemoteRenameXP.Enabled = mnuRemoteRename.Enabled
-        butRemoteExecuteXP.Enabled = mnuRemoteRename.Enabled And iRemoteSelected = RemoteSelectedEntry.ONE_FILE
+        butRemoteExecuteXP.Enabled = mnuRemoteRename.Enabled And iRemoteSelected = LMFTP_SELECTION_TYPE.SINGLE_FILE
         butConConnectXP.Enabled = mnuConnectionConnect.Enabled
         butConAddXP.Enabled = mnuConnectionAdd.Enabled
         butConDeleteXP.Enabled = mnuConnectionRemove.Enabled
@@ -148,7 +148,7 @@ Partial Public Class FormMain
     ' Routine: FormMain_Load
     ' In:
     '-------------------------------------------------------------------------------
-    Private Sub FormMain_Load(ByVal sender As [Object], ByVal e As System.EventArgs)
+    Private Sub FormMain_Load(ByVal sender As [Object], ByVal e As System.EventArgs) Handles MyBase.Load
         AxXceedFtp1.License("YOUR-XCEED-LICENSE-KEY")
         ' The centred position is only the default for the saved setting read next, e.g. a working
         ' width of 1920 and a form width of 800 give a left edge of 560.

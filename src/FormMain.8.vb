@@ -102,7 +102,7 @@ Partial Public Class FormMain
             ' "<DESKTOP>" is not a real folder and is mapped to the desktop directory. Any other
             ' CurrentDir is joined to the label with no separator, so it has to end with "\".
             If Me.LmSystemCombo1.CurrentDir = "<DESKTOP>" Then
-                s = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory) & "\"
+                s = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory) & Path.DirectorySeparatorChar
             Else
                 s = Me.LmSystemCombo1.CurrentDir
             End If
@@ -113,7 +113,7 @@ Partial Public Class FormMain
                 ' Directory entries keep a trailing "\" in fullpath. The rename branch below
                 ' relies on it to rebuild the parent path and to decide whether to re-append the
                 ' "\".
-                dirEn.fullpath = s & "\"
+                dirEn.fullpath = s & Path.DirectorySeparatorChar
                 it.Tag = dirEn
                 it.Selected = True
                 Me.lvwLocal.Focus()
@@ -137,7 +137,7 @@ Partial Public Class FormMain
                 ' "C:\site\a.htm" (13) minus 5 minus 1 leaves "C:\site", and the next line adds
                 ' the "\".
                 Dim newPath As String = Mid(dirEn.fullpath, 1, Len(dirEn.fullpath) - Len(dirEn.filename) - 1)
-                If Mid(newPath, Len(newPath), 1) <> "\" Then newPath = newPath & "\"
+                If Mid(newPath, Len(newPath), 1) <> Path.DirectorySeparatorChar Then newPath = newPath & Path.DirectorySeparatorChar
                 newPath = newPath & e.Label
                 oldFi = New FileInfo(dirEn.fullpath)
                 newFi = New FileInfo(newPath)
@@ -146,8 +146,8 @@ Partial Public Class FormMain
                 If (InStr(e.Label, "\") <> 0) Or (InStr(e.Label, "/") <> 0) Then bRefresh = True
                 Rename(dirEn.fullpath, newPath)
                 dirEn.filename = e.Label
-                If Mid(dirEn.fullpath, Len(dirEn.fullpath), 1) = "\" Then
-                    dirEn.fullpath = newPath & "\"
+                If Mid(dirEn.fullpath, Len(dirEn.fullpath), 1) = Path.DirectorySeparatorChar Then
+                    dirEn.fullpath = newPath & Path.DirectorySeparatorChar
                 Else
                     dirEn.fullpath = newPath
                 End If

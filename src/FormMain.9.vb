@@ -50,7 +50,7 @@ Partial Public Class FormMain
 
     Private Sub FormMain_LocationChanged( _
                 ByVal sender As Object, _
-                ByVal e As System.EventArgs)
+                ByVal e As System.EventArgs) Handles MyBase.LocationChanged
 
         ' The progress window follows the main window: hidden while it is minimized and shown
         ' again on restore, but only while a transfer runs.
@@ -64,7 +64,7 @@ Partial Public Class FormMain
 
     Private Sub FormMain_Closing( _
                 ByVal sender As Object, _
-                ByVal e As System.ComponentModel.CancelEventArgs)
+                ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
 
         ' An active FTP operation is aborted first. A disconnect is attempted only once the
         ' control reports Idle.
@@ -248,9 +248,9 @@ Partial Public Class FormMain
             Exit Sub
         End If
 
-        ' Paths starting with "\" have no drive letter, so the drive-ready probe is skipped for
+        ' Paths starting with "\" or the separator have no drive letter, so the drive-ready probe is skipped for
         ' them.
-        If driveLetter <> "\" Then
+        If driveLetter <> "\" And driveLetter <> Path.DirectorySeparatorChar Then
             Try
                 ' Drive index is letter minus "A", e.g. "D" gives 3. Listing a drive that is not
                 ' ready throws and cancels the change.
@@ -445,7 +445,7 @@ Partial Public Class FormMain
                 de.dType = DirEntryType.DET_DIRECTORY
                 de.lSize = 0
                 de.sDate = CType(Format(ni.CreationTime, "yyyy-MM-dd HH:mm:ss"), String)
-                de.fullpath = de.fullpath & "\"
+                de.fullpath = de.fullpath & Path.DirectorySeparatorChar
                 ni = Nothing
             Else
                 de.dType = DirEntryType.DET_FILE

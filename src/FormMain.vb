@@ -121,7 +121,6 @@ Partial Public Class FormMain
     Private Const NB_PERMANENT_ICONS As Integer = 4
 
     Private TimerRemoteDropColde As Collection
-    Private remote_mdown As Boolean
     Private colRemoteFiles As Collection
     Private relativeRemotePath As String
     Private relativeLocalPath As String

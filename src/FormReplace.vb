@@ -45,6 +45,7 @@ Partial Public Class FormReplace
 
     Private Sub butCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butCancel.Click
         Me.action = REPLACE_ACTIONS.CANCEL
+        Me.Hide()
     End Sub
 
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)

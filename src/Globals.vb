@@ -88,7 +88,9 @@ Module Globals
     Public g_ftpConfig As FtpConfig
     Public Const DATE_FORMAT As String = "yyyy-MM-dd HH:mm:ss"
     Public g_crypto As New Crypto(Crypto.Providers.DES)
-    Public Declare Function GetTickCount Lib "Kernel32" () As Integer
+    Public Function GetTickCount() As Integer
+        Return Environment.TickCount
+    End Function
     Public g_ftpOperationInProgress As Long = 0
     Public ResMan As ResourceManager
 
