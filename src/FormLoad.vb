@@ -15,6 +15,7 @@ Public Class FormLoad
     ''' </summary>
     Private Sub Timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer.Tick
         Timer.Enabled = False
+        MyClass.Hide()
         MyClass.Close()
     End Sub
 

@@ -382,13 +382,15 @@ Partial Public Class FormMain
                 colBatch.Add(de)
                 If Not TransferFiles(colBatch, False) OrElse Not File.Exists(de.fullpath) Then Exit Sub
             End If
-            If action = "<EDIT>" Then
-                startInfo = New ProcessStartInfo(IIf(Path.DirectorySeparatorChar = "\"c, "notepad.exe", "xdg-open"), Chr(34) & de.fullpath & Chr(34))
+            If Path.DirectorySeparatorChar <> "\"c Then
+                ' Mono can't shell-execute a document: the desktop's opener does it.
+                startInfo = New ProcessStartInfo("xdg-open", Chr(34) & de.fullpath & Chr(34))
+            ElseIf action = "<EDIT>" Then
+                startInfo = New ProcessStartInfo("notepad.exe", Chr(34) & de.fullpath & Chr(34))
             Else
                 startInfo = New ProcessStartInfo(de.fullpath)
                 startInfo.Verb = action
             End If
-            startInfo.UseShellExecute = True
             Process.Start(startInfo)
         Catch ex As Exception
             MsgBox(ResMan.GetString("ExceptionMsg") & vbCrLf & ex.Message, MsgBoxStyle.Critical, "")
