@@ -207,7 +207,12 @@ Public NotInheritable Class MainWindow
     End Sub
 
     Public Function Run(ByVal name As String, ParamArray args() As Object) As Object
-        Return Ui.Run(Function() Ui.Invoke(Form, name, args))
+        Return Answering(Nothing, name, args)
+    End Function
+
+    ' Calls a FormMain member; handler answers the modal dialogs it opens.
+    Public Function Answering(ByVal handler As Func(Of Form, Boolean), ByVal name As String, ParamArray args() As Object) As Object
+        Return Ui.Run(Function() Ui.Invoke(Form, name, args), handler)
     End Function
 
     ' Connects to the saved connection at row as a double-click on it does.
