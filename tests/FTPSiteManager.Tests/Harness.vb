@@ -185,6 +185,15 @@ Public NotInheritable Class MainWindow
 
     Public Sub New(ParamArray connections() As FtpConnection)
         Directory.CreateDirectory(LocalRoot)
+        SaveSettings(connections)
+        Ui.Seen.Clear()
+        Form = Ui.Run(Function() New FormMain())
+        Ui.Run(Sub() Form.Show())
+        Ui.Run(Sub() Form.LmSystemCombo1.CurrentDir = LocalRoot)
+    End Sub
+
+    ' Clears the program's settings, keeping the licence's, and saves connections.
+    Public Shared Sub SaveSettings(ByVal connections() As FtpConnection)
         Ui.Run(Sub()
                    For Each section As String In {"Connections", "Disposition", "Config", "Firewall", "SiteUpload"}
                        Try
@@ -200,10 +209,6 @@ Public NotInheritable Class MainWindow
                    g_connections = New Collection
                    g_ftpOperationInProgress = 0
                End Sub)
-        Ui.Seen.Clear()
-        Form = Ui.Run(Function() New FormMain())
-        Ui.Run(Sub() Form.Show())
-        Ui.Run(Sub() Form.LmSystemCombo1.CurrentDir = LocalRoot)
     End Sub
 
     Public Function Run(ByVal name As String, ParamArray args() As Object) As Object
