@@ -168,6 +168,9 @@ Partial Public Class FormMain
     Private Sub lvwRemote_AfterLabelEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) _
         Handles lvwRemote.AfterLabelEdit
         Dim i As Integer
+        ' Mono starts an edit on a click on the selected row; a double-click may list another
+        ' folder before that edit ends, so its row can be gone.
+        If e.Item >= Me.lvwRemote.Items.Count Then Return
         Dim lvit As ListViewItem = Me.lvwRemote.Items(e.Item)
         If e.Label = "" Or lvit.Text = e.Label Then
             ' wasn't renaming an existing file. Cancel edit.
