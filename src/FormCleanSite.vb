@@ -39,14 +39,14 @@ Public Class FormCleanSite
         SaveSetting("DALSATIX FTP Site Manager", "CleanSite", "RemoteDir", txtDestDir.Text)
 
         blnOkPressed = True
-        ' Hidden rather than closed so blnOkPressed and the control values stay readable
+        ' A closed modal dialog is not disposed, so blnOkPressed and the control values stay readable
         ' afterwards.
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub butCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butCancel.Click
         blnOkPressed = False
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Public Sub LoadPreviousDateTime()

@@ -68,14 +68,14 @@ Friend Class FormConfig
         
         'That's all
         blnOkPressed = True
-        ' Hide keeps the instance alive, so the caller can still read blnOkPressed.
-        Me.Hide()
+        ' A closed modal dialog stays alive, so the caller can still read blnOkPressed.
+        Me.Close()
     End Sub
     
     Private Sub butCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles butCancel.Click
         blnOkPressed = False
-        Me.Hide()
+        Me.Close()
     End Sub
     
     Private Sub FormConfig_Load(ByVal sender As Object, ByVal e As System.EventArgs) _

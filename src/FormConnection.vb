@@ -187,9 +187,9 @@ Friend Class FormConnection
         End If
         blnOkPressed = True
         blnConnectPressed = False
-        ' Hide rather than close, so the caller can still read blnOkPressed, blnConnectPressed and
+        ' A closed modal dialog stays alive, so the caller can still read blnOkPressed, blnConnectPressed and
         ' the updated connection.
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub butConnect_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles butConnect.Click
@@ -204,7 +204,7 @@ Friend Class FormConnection
     Private Sub butCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles butCancel.Click
         blnOkPressed = False
         blnConnectPressed = False
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub FormConnection_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

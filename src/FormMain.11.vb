@@ -147,6 +147,7 @@ Partial Public Class FormMain
             DeleteInProgress = True
             For Each index In CopySelectedIndexCollection(lvwRemote.SelectedIndices)
                 de = lvwRemote.Items(index).Tag
+                colDelete.Add(de)
                 If de.dType = DirEntryType.DET_DIRECTORY Then
                     GetRemoteBranch(de.filename & "/")
                     For Each item In colRemoteFiles
@@ -154,7 +155,6 @@ Partial Public Class FormMain
                         colDelete.Add(item)
                     Next
                 End If
-                colDelete.Add(de)
             Next
             ' Files first, then the folders from the deepest up.
             For Each de In colDelete

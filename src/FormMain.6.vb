@@ -178,6 +178,7 @@ Partial Public Class FormMain
         End If
         Dim lvwRemoteItem As ListViewItem
         lvwRemoteItem = lvwRemote.SelectedItems.Item(0)
+        lvwRemoteItem.Focused = True
         lvwRemoteItem.BeginEdit()
     End Sub
 
@@ -245,6 +246,7 @@ Partial Public Class FormMain
         lvwRemoteItem.Tag = dirent
 
         'Edit label
+        lvwRemoteItem.Focused = True
         lvwRemoteItem.BeginEdit()
 
     End Sub

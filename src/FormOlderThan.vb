@@ -27,15 +27,15 @@ Partial Public Class FormOlderThan
     End Sub
 
     Private Sub butOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butOK.Click
-        ' Hide rather than Close keeps the form alive, so the caller can still read the pickers
+        ' A closed modal dialog stays alive, so the caller can still read the pickers
         ' and this flag.
         blnOkPressed = True
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub butCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butCancel.Click
         blnOkPressed = False
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub HelpDlg()

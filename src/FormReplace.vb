@@ -23,29 +23,29 @@ Partial Public Class FormReplace
 
     Private Sub butOverwrite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butOverwrite.Click
         Me.action = REPLACE_ACTIONS.OVERWRITE
-        ' Hiding rather than closing keeps the form alive, so the caller can still read
+        ' A closed modal dialog stays alive, so the caller can still read
         ' action.
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub butSkip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butSkip.Click
         Me.action = REPLACE_ACTIONS.SKIP
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub butOverwriteAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butOverwriteAll.Click
         Me.action = REPLACE_ACTIONS.OVERWRITE_ALL
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub butSkipAllDuplicates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.action = REPLACE_ACTIONS.SKIP_ALL
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub butCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butCancel.Click
         Me.action = REPLACE_ACTIONS.CANCEL
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)

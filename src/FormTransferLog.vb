@@ -58,7 +58,7 @@ Partial Public Class FormTransferLog
 
 	Private Sub butRetryAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butRetryAll.Click
 		m_retriesCollection = m_colFailed
-		Me.Hide()
+		Me.Close()
 	End Sub
 
 	Private Sub butRetrySelected_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butRetrySelected.Click
@@ -79,14 +79,14 @@ Partial Public Class FormTransferLog
 				m_retriesCollection.Add(de)
 			End If
 		Next
-		Me.Hide()
+		Me.Close()
 	End Sub
 
 	Private Sub butClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butClose.Click
 		' Nothing tells the caller to retry nothing; it is also the value before any button is
 		' pressed.
 		m_retriesCollection = Nothing
-		Me.Hide()
+		Me.Close()
 	End Sub
 
 	Private Sub lvwLog_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvwLog.SelectedIndexChanged

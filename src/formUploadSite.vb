@@ -47,14 +47,14 @@ Public Class FormUploadSite
         SaveSetting("DALSATIX FTP Site Manager", "SiteUpload", "SrcDir", txtSourceDir.Text)
         SaveSetting("DALSATIX FTP Site Manager", "SiteUpload", "DestDir", txtDestDir.Text)
         blnOkPressed = True
-        ' Hide rather than Close, so the caller can still read blnOkPressed and the fields once
+        ' A closed modal dialog stays alive, so the caller can still read blnOkPressed and the fields once
         ' ShowDialog returns.
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub butCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butCancel.Click
         blnOkPressed = False
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Public Sub LoadPreviousDateTime()

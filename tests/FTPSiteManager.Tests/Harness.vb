@@ -181,6 +181,8 @@ Public NotInheritable Class MainWindow
     Implements IDisposable
 
     Public ReadOnly Form As FormMain
+    ' Answers the dialogs of the next start.
+    Public Shared Handler As Func(Of Form, Boolean)
     Public ReadOnly LocalRoot As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()) & Path.DirectorySeparatorChar
 
     Public Sub New(ParamArray connections() As FtpConnection)
@@ -188,7 +190,8 @@ Public NotInheritable Class MainWindow
         SaveSettings(connections)
         Ui.Seen.Clear()
         Form = Ui.Run(Function() New FormMain())
-        Ui.Run(Sub() Form.Show())
+        Ui.Run(Sub() Form.Show(), Handler)
+        Handler = Nothing
         Ui.Run(Sub() Form.LmSystemCombo1.CurrentDir = LocalRoot)
     End Sub
 

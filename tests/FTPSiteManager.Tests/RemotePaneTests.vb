@@ -95,12 +95,13 @@ Public Class RemotePaneTests
     <Fact>
     Public Sub MakesAndRenamesARemoteFolder()
         Using server As New FtpServer(), main As New MainWindow(server.Connection("Site"))
+            server.Write("keep/x.txt", "x")
             main.Connect()
             main.Run("mnuRemoteMkdir_Click", Nothing, EventArgs.Empty)
             Assert.True(Directory.Exists(Path.Combine(server.Root, "New Folder")))
             Dim row As Integer = Ui.Run(Function() main.Form.lvwRemote.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "New Folder").Index)
             main.Run("lvwRemote_AfterLabelEdit", main.Form.lvwRemote, New LabelEditEventArgs(row, "site"))
-            Assert.Equal({"site"}, Directory.GetDirectories(server.Root).Select(Function(d) Path.GetFileName(d)))
+            Assert.Equal({"keep", "site"}, Directory.GetDirectories(server.Root).Select(Function(d) Path.GetFileName(d)).OrderBy(Function(d) d))
         End Using
     End Sub
 
