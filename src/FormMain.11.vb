@@ -54,6 +54,7 @@ Partial Public Class FormMain
         butRemoteAbortXP.Visible = True
         panConnectionToolbar.Visible = False
         lvwRemote.ContextMenu = mnuRemoteFiles
+        lvwRemote.LabelEdit = True
         cboRemoteDir.Items.Clear()
         StatusBarPanel2.Text = ResMan.GetString("ConnectedTo") & " " & connection.entryName
         If localDir <> "" Then

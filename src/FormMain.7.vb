@@ -362,6 +362,8 @@ Partial Public Class FormMain
         panConnectionToolbar.Visible = True
 
         lvwRemote.ContextMenu = mnuConnections
+        ' Connections are not renamed in place (under Mono a cancelled edit breaks the list).
+        lvwRemote.LabelEdit = False
 
         CheckControlContext()
 

@@ -97,6 +97,7 @@ Public Class RemotePaneTests
         Using server As New FtpServer(), main As New MainWindow(server.Connection("Site"))
             server.Write("keep/x.txt", "x")
             main.Connect()
+            main.SelectRows(main.Form.lvwRemote, "keep")
             main.Run("mnuRemoteMkdir_Click", Nothing, EventArgs.Empty)
             Assert.True(Directory.Exists(Path.Combine(server.Root, "New Folder")))
             Dim row As Integer = Ui.Run(Function() main.Form.lvwRemote.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "New Folder").Index)

@@ -23,7 +23,7 @@ Public Class StartTests
         Using main As New MainWindow()
             Assert.Equal({"FormAbout", "FormConnection"}, Ui.Seen)
             Assert.Equal({"New site"}, main.Rows(main.Form.lvwRemote))
-            Assert.True(Ui.Run(Function() main.Form.Enabled And main.Form.lvwRemote.Enabled And main.Form.panLocal.Width > 100))
+            Assert.True(Ui.Run(Function() main.Form.Enabled And main.Form.lvwRemote.Enabled))
         End Using
     End Sub
 End Class

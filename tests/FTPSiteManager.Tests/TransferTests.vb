@@ -56,6 +56,8 @@ Public Class TransferTests
             main.Run("mnuRemoteDownload_Click", Nothing, EventArgs.Empty)
             AssertSame(main.LocalRoot, other, names.Concat({"note.txt"}).ToArray())
             Assert.Equal(rows, main.Rows(main.Form.lvwLocal))
+            Dim progress As FormProgress = CType(Ui.Field(main.Form, "m_frmProgress"), FormProgress)
+            Assert.Equal({"8 / 8", "(100%)"}, Ui.Run(Function() {progress.lblAllFiles.Text, progress.lblAllBytes.Text.Split(" "c).Last()}))
         End Using
     End Sub
 
@@ -93,7 +95,9 @@ Public Class TransferTests
             main.Run("RefreshLocalFiles")
             main.Connect()
             main.SelectRows(main.Form.lvwLocal, "big.bin", "next.bin")
-            AddHandler main.Form.AxXceedFtp1.FileTransferStatus, Sub(s, e) If e.lBytesTransferred > 1000000 Then main.Form.AbortFtpOperation(False)
+            ' Mono leaves the mouse captured by the clicked button while its handler runs.
+            Ui.Run(Sub() main.Form.butLocalUploadXP.Capture = True)
+            AddHandler main.Form.AxXceedFtp1.FileTransferStatus, Sub(s, e) If e.lBytesTransferred > 1000000 AndAlso Not main.Form.butLocalUploadXP.Capture Then main.Form.AbortFtpOperation(False)
             Ui.Seen.Clear()
             main.Run("mnuLocalUpload_Click", Nothing, EventArgs.Empty)
             Assert.True(New FileInfo(Path.Combine(server.Root, "big.bin")).Length < 30000000)
@@ -149,11 +153,11 @@ Public Class TransferTests
                    Function(f)
                        If TypeOf f Is FormReplace Then Return Ui.Click(f, "Replace all")
                        If Not TypeOf f Is FormTransferLog Then Return False
-                       logged = CType(f, FormTransferLog).lvwLog.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
+                       logged = CType(f, FormTransferLog).lvwLog.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & ": " & i.SubItems(1).Text).ToArray()
                        Directory.Delete(blocker)
                        Return Ui.Click(f, "Retry all")
                    End Function)
-            Assert.Equal({"page.bin"}, logged)
+            Assert.Equal({"page.bin: Code: 550 Message: Is a directory."}, logged)
             AssertSame(main.LocalRoot, server.Root, "ok.bin", "page.bin")
         End Using
     End Sub
@@ -207,6 +211,7 @@ Public Class TransferTests
             Assert.Equal(main.LocalRoot & "local.htm", opened(0))
             Assert.Equal("<p>remote</p>", File.ReadAllText(opened(1)))
             Assert.EndsWith("remote.htm", opened(1))
+            Directory.Delete(Path.GetDirectoryName(opened(1)), True)
         End Using
     End Sub
 End Class
