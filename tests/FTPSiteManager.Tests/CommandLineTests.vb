@@ -10,10 +10,10 @@ Public Class CommandLineTests
             MainWindow.SaveSettings({server.Connection("Site")})
             Dim program As Process = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" -PathDir ""\""{1}\"""" -Date 2000/01/01 -Time 00:00:00", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FTPSiteManager.exe"), site)) With {.UseShellExecute = False})
             Try
-                For Each title As String In {"About FTP Site Manager", "Upload site"}
-                    Xdotool("search --sync --onlyvisible --name ""^" & title & "$"" windowfocus --sync key Return")
-                Next
                 Dim deadline As Date = Now.AddSeconds(60)
+                For Each title As String In {"About FTP Site Manager", "Upload site"}
+                    PressEnter(program.Id, title, deadline)
+                Next
                 Do Until File.Exists(Path.Combine(server.Root, "img", "a.txt")) Or Now > deadline
                     Threading.Thread.Sleep(200)
                 Loop
@@ -26,8 +26,15 @@ Public Class CommandLineTests
         End Using
     End Sub
 
-    Private Shared Sub Xdotool(ByVal args As String)
-        Dim tool As Process = Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False})
-        Assert.True(tool.WaitForExit(30000))
+    ' Presses Enter in the window of this title, as a user does, until it goes away.
+    Private Shared Sub PressEnter(ByVal pid As Integer, ByVal title As String, ByVal deadline As Date)
+        Dim shown As Boolean = False
+        Do While Now < deadline
+            Dim tool As Process = Process.Start(New ProcessStartInfo("xdotool", "search --onlyvisible --pid " & pid & " --name ""^" & title & "$"" windowfocus key Return") With {.UseShellExecute = False})
+            tool.WaitForExit()
+            If shown And tool.ExitCode <> 0 Then Return
+            shown = shown Or tool.ExitCode = 0
+            Threading.Thread.Sleep(500)
+        Loop
     End Sub
 End Class
