@@ -47,7 +47,7 @@ Public Class RemotePaneTests
             Assert.Equal({"Site"}, main.Rows(main.Form.lvwRemote))
             Dim web As String = Directory.CreateDirectory(Path.Combine(main.LocalRoot, "web")).FullName & Path.DirectorySeparatorChar
             main.SelectRows(main.Form.lvwRemote, "Site")
-            RunAnswering(main, Function(f)
+            main.Answering(Function(f)
                                    If Not TypeOf f Is FormConnection Then Return False
                                    CType(f, FormConnection).txtLocalDir.Text = web
                                    Return Ui.Click(f, "Connect")
@@ -56,7 +56,7 @@ Public Class RemotePaneTests
             Assert.Equal(web, Ui.Run(Function() main.Form.LmSystemCombo1.CurrentDir))
             Assert.Equal("Site", GetSetting("DALSATIX FTP Site Manager", "Connections", "last", ""))
             g_ftpConfig.confirmDisconnect = 1
-            RunAnswering(main, Function(f) Ui.Click(f, "No"), "butUpDirRemoteXP_Click", Nothing, EventArgs.Empty)
+            main.Answering(Function(f) Ui.Click(f, "No"), "butUpDirRemoteXP_Click", Nothing, EventArgs.Empty)
             Assert.Equal({"page.htm"}, main.Rows(main.Form.lvwRemote))
             Ui.Seen.Clear()
             main.Run("butUpDirRemoteXP_Click", Nothing, EventArgs.Empty)
@@ -79,13 +79,13 @@ Public Class RemotePaneTests
             Assert.Equal({"a", "c"}, main.Rows(main.Form.lvwRemote))
             Ui.Run(Sub() main.Form.cboRemoteDir.SelectedItem = "/a/")
             Assert.Equal({"b"}, main.Rows(main.Form.lvwRemote))
-            RunAnswering(main, Function(f) TypeInto(f, "/c"), "mnuRemoteGoto_Click", Nothing, EventArgs.Empty)
+            main.Answering(Function(f) TypeInto(f, "/c"), "mnuRemoteGoto_Click", Nothing, EventArgs.Empty)
             Assert.Equal({"g.txt"}, main.Rows(main.Form.lvwRemote))
             server.Write("c/h.txt", "h")
             main.Run("mnuRemoteRefresh_Click", Nothing, EventArgs.Empty)
             Assert.Equal({"g.txt", "h.txt"}, main.Rows(main.Form.lvwRemote))
             Ui.Seen.Clear()
-            RunAnswering(main, Function(f) TypeInto(f, "/none"), "mnuRemoteGoto_Click", Nothing, EventArgs.Empty)
+            main.Answering(Function(f) TypeInto(f, "/none"), "mnuRemoteGoto_Click", Nothing, EventArgs.Empty)
             Assert.StartsWith("Could not open this folder. /none", Ui.Seen.Last())
             Assert.Equal("/c/", Ui.Run(Function() main.Form.cboRemoteDir.Text))
             Assert.Equal({"g.txt", "h.txt"}, main.Rows(main.Form.lvwRemote))
@@ -128,7 +128,7 @@ Public Class RemotePaneTests
             WriteDated(server, "old.htm", "new.htm", "dir/old.txt", "dir/new.txt")
             main.Connect()
             main.SelectRows(main.Form.lvwRemote, "old.htm", "new.htm", "dir")
-            RunAnswering(main, Function(f)
+            main.Answering(Function(f)
                                    If Not TypeOf f Is FormOlderThan Then Return False
                                    CType(f, FormOlderThan).dtDate.Value = New Date(2021, 1, 1)
                                    Return Ui.Click(f, "OK")
@@ -143,7 +143,7 @@ Public Class RemotePaneTests
         Using server As New FtpServer(), main As New MainWindow(server.Connection("Other"), server.Connection("Site"))
             WriteDated(server, "www/old.htm", "www/new.htm", "www/sub/old.txt", "old.htm")
             For Each byDate As Boolean In {True, False}
-                RunAnswering(main, Function(f)
+                main.Answering(Function(f)
                                        Dim d As FormCleanSite = TryCast(f, FormCleanSite)
                                        If d Is Nothing Then Return False
                                        d.cboConnections.SelectedIndex = 1
@@ -179,7 +179,7 @@ Public Class RemotePaneTests
     Public Sub AddsEditsAndRemovesConnectionsRefusingIncompleteOnes()
         Using main As New MainWindow(New FtpConnection() With {.entryName = "Site", .hostName = "h", .port = 21, .username = "u"})
             Ui.Seen.Clear()
-            RunAnswering(main, Function(f)
+            main.Answering(Function(f)
                                    Dim c As FormConnection = TryCast(f, FormConnection)
                                    If c Is Nothing Then Return False
                                    For Each values As String() In {({"", "h", "21", "u"}), ({"SITE", "h", "21", "u"}), ({"New", "", "21", "u"}), ({"New", "h", "x", "u"}), ({"New", "h", "21", ""}), ({"New", "h", "21", "u"})}
@@ -194,7 +194,7 @@ Public Class RemotePaneTests
             Assert.Equal({"FormConnection", "Please enter a name for this connection.", "A connection with this name already exists.", "Please enter the host name of the FTP server.", "The port must be a number from 0 to 65535.", "Please enter a user name."}, Ui.Seen)
             Assert.Equal({"New", "Site"}, main.Rows(main.Form.lvwRemote))
             main.SelectRows(main.Form.lvwRemote, "New")
-            RunAnswering(main, Function(f)
+            main.Answering(Function(f)
                                    If Not TypeOf f Is FormConnection Then Return False
                                    CType(f, FormConnection).txtEntryName.Text = "Renamed"
                                    Return Ui.Click(f, "OK")
@@ -209,9 +209,6 @@ Public Class RemotePaneTests
     End Sub
 
     ' Calls a FormMain handler on the UI thread; its dialogs go to handler first.
-    Private Shared Sub RunAnswering(ByVal main As MainWindow, ByVal handler As Func(Of Form, Boolean), ByVal name As String, ParamArray args() As Object)
-        Ui.Run(Sub() Ui.Invoke(main.Form, name, args), handler)
-    End Sub
 
     ' Answers an input box with text.
     Private Shared Function TypeInto(ByVal form As Form, ByVal text As String) As Boolean

@@ -110,11 +110,12 @@ Public Class TransferTests
     <Fact>
     Public Sub UploadsAWholeSiteOrOnlyTheFilesChangedSinceADate()
         Using server As New FtpServer(), main As New MainWindow(server.Connection("Site"))
-            Dim site As String = Path.Combine(main.LocalRoot, "site")
-            Dim names As String() = {"new.bin", "old.bin", "sub/new.bin", "sub/old.bin"}
-            Fill(site, names)
+            CType(g_connections(1), FtpConnection).startPage = "index.html"
+            Dim local As String = Path.Combine(main.LocalRoot, "site")
+            Dim names As String() = {"new.bin", "old.bin", "sub/new.bin", "sub/old.bin", "sub/index.html", "other/x.bin"}
+            Fill(local, names)
             For Each name As String In names
-                File.SetLastWriteTime(Path.Combine(site, name), If(name.EndsWith("new.bin"), New Date(2023, 6, 1, 12, 30, 0), New Date(2023, 6, 1, 11, 30, 0)))
+                File.SetLastWriteTime(Path.Combine(local, name), If(name.EndsWith("new.bin"), New Date(2023, 6, 1, 12, 30, 0), New Date(2023, 6, 1, 11, 30, 0)))
             Next
             For Each dest As String In {"all", "changed"}
                 Directory.CreateDirectory(Path.Combine(server.Root, dest))
@@ -123,7 +124,7 @@ Public Class TransferTests
                            Dim d As FormUploadSite = TryCast(f, FormUploadSite)
                            If d Is Nothing Then Return False
                            d.cboConnections.SelectedIndex = 0
-                           d.txtSourceDir.Text = site
+                           d.txtSourceDir.Text = local
                            d.txtDestDir.Text = "/" & dest
                            d.radAllFiles.Checked = dest = "all"
                            d.radByDateTime.Checked = dest <> "all"
@@ -133,8 +134,10 @@ Public Class TransferTests
                        End Function)
                 Assert.Equal("The site upload is complete.", Ui.Seen.Last())
             Next
-            AssertSame(site, Path.Combine(server.Root, "all"), names)
-            AssertSame(site, Path.Combine(server.Root, "changed"), "new.bin", "sub/new.bin")
+            ' Only the whole site is checked for the start page: the root and "other" lack it.
+            Assert.Single(Ui.Seen, ResMan.GetString("StartPageMissing") & " index.html" & vbCrLf & "/" & vbCrLf & "other")
+            AssertSame(local, Path.Combine(server.Root, "all"), names)
+            AssertSame(local, Path.Combine(server.Root, "changed"), "new.bin", "sub/new.bin")
             Assert.Equal(2, Directory.GetFiles(Path.Combine(server.Root, "changed"), "*", SearchOption.AllDirectories).Length)
         End Using
     End Sub
