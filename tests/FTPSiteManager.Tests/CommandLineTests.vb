@@ -32,6 +32,9 @@ Public Class CommandLineTests
         Do While Now < deadline
             Dim tool As Process = Process.Start(New ProcessStartInfo("xdotool", "search --onlyvisible --pid " & pid & " --name ""^" & title & "$"" windowfocus key Return") With {.UseShellExecute = False})
             tool.WaitForExit()
+            ' Enter closes a window on its press, and xdotool can fail before the release: a key
+            ' left down would repeat into every later window.
+            Process.Start(New ProcessStartInfo("xdotool", "keyup Return") With {.UseShellExecute = False}).WaitForExit()
             If shown And tool.ExitCode <> 0 Then Return
             shown = shown Or tool.ExitCode = 0
             Threading.Thread.Sleep(500)

@@ -114,6 +114,8 @@ Public Class TransferTests
             Dim local As String = Path.Combine(main.LocalRoot, "site")
             Dim names As String() = {"new.bin", "old.bin", "sub/new.bin", "sub/old.bin", "sub/index.html", "other/x.bin"}
             Fill(local, names)
+            ' A text page goes in text mode, which may change random bytes: it gets plain text.
+            File.WriteAllText(Path.Combine(local, "sub/index.html"), "<p>start</p>")
             For Each name As String In names
                 File.SetLastWriteTime(Path.Combine(local, name), If(name.EndsWith("new.bin"), New Date(2023, 6, 1, 12, 30, 0), New Date(2023, 6, 1, 11, 30, 0)))
             Next
