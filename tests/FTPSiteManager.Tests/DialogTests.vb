@@ -4,16 +4,16 @@ Public Class DialogTests
         Using main As New MainWindow()
             Ui.Seen.Clear()
             main.Answering(Function(form As Form) As Boolean
-                                                                              If TypeOf form Is FormAbout Then Return Ui.Click(form, "Register") And Ui.Click(form, "OK")
-                                                                              If Not TypeOf form Is FormRegister Then Return False
-                                                                              Dim register As FormRegister = CType(form, FormRegister)
-                                                                              register.ButOK.PerformClick()
-                                                                              register.TextName.Text = "Tester"
-                                                                              register.TextSERIALNO1.Text = "1234"
-                                                                              register.ButOK.PerformClick()
-                                                                              register.Close()
-                                                                              Return True
-                                                                          End Function, "mnuHelpAbout_Click", Nothing, EventArgs.Empty)
+                               If TypeOf form Is FormAbout Then Return Ui.Click(form, "Register") And Ui.Click(form, "OK")
+                               If Not TypeOf form Is FormRegister Then Return False
+                               Dim register As FormRegister = CType(form, FormRegister)
+                               register.ButOK.PerformClick()
+                               register.TextName.Text = "Tester"
+                               register.TextSERIALNO1.Text = "1234"
+                               register.ButOK.PerformClick()
+                               register.Close()
+                               Return True
+                           End Function, "mnuHelpAbout_Click", Nothing, EventArgs.Empty)
             Assert.Equal({"FormAbout", "FormRegister", ResMan.GetString("RES_ERM_REGNONAME"), ResMan.GetString("RES_ERM_REGINVALIDSERIAL")}, Ui.Seen)
         End Using
     End Sub

@@ -246,6 +246,11 @@ Public NotInheritable Class MainWindow
         Return Ui.Run(Function() list.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).OrderBy(Function(s) s).ToArray())
     End Function
 
+    ' The texts of the cells of the row named name.
+    Public Function Cells(ByVal list As ListView, ByVal name As String) As String()
+        Return Ui.Run(Function() list.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = name).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text).ToArray())
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Ui.Run(Sub()
                    Try

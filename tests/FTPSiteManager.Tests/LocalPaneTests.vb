@@ -6,7 +6,7 @@ Public Class LocalPaneTests
             Directory.CreateDirectory(Path.Combine(main.LocalRoot, "img", "small"))
             main.Run("RefreshLocalFiles")
             Assert.Equal({"img", "page.htm"}, main.Rows(main.Form.lvwLocal))
-            Dim cells As String() = Ui.Run(Function() main.Form.lvwLocal.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "page.htm").SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text).ToArray())
+            Dim cells As String() = main.Cells(main.Form.lvwLocal, "page.htm")
             Assert.Equal("3 KB", cells(1))
             Assert.Equal(Format(File.GetLastWriteTime(Path.Combine(main.LocalRoot, "page.htm")), "yyyy-MM-dd HH:mm:ss"), cells(3))
             main.SelectRows(main.Form.lvwLocal, "img")

@@ -7,7 +7,7 @@ Public Class RemotePaneTests
             File.SetLastWriteTime(Path.Combine(server.Root, "page.htm"), New Date(2020, 5, 6, 7, 8, 9))
             main.Connect()
             Assert.Equal({"img", "page.htm"}, main.Rows(main.Form.lvwRemote))
-            Dim cells As String() = Ui.Run(Function() main.Form.lvwRemote.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "page.htm").SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text).ToArray())
+            Dim cells As String() = main.Cells(main.Form.lvwRemote, "page.htm")
             Assert.Equal("3 KB", cells(1))
             Assert.Equal("2020-05-06 07:08:09", cells(3))
             Assert.Contains("Site", Ui.Run(Function() main.Form.StatusBarPanel2.Text))
@@ -207,8 +207,6 @@ Public Class RemotePaneTests
             Assert.Equal("Renamed", CType(g_connections(1), FtpConnection).entryName)
         End Using
     End Sub
-
-    ' Calls a FormMain handler on the UI thread; its dialogs go to handler first.
 
     ' Answers an input box with text.
     Private Shared Function TypeInto(ByVal form As Form, ByVal text As String) As Boolean
