@@ -30,24 +30,24 @@ Partial Public Class FormAbout
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        System.Diagnostics.Process.Start(LinkLabel1.Text)
+        OpenLink(LinkLabel1.Text)
     End Sub
     Private Sub LinkLabel2_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        System.Diagnostics.Process.Start(LinkLabel2.Text)
+        OpenLink(LinkLabel2.Text)
     End Sub
     ''' <summary>
     ''' The label text must be a bare address, since mailto: is added here.
     ''' </summary>
     Private Sub LinkLabel3_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
-        System.Diagnostics.Process.Start("mailto:" + LinkLabel3.Text)
+        OpenLink("mailto:" + LinkLabel3.Text)
     End Sub
 
     Private Sub LinkLabel4_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
-        System.Diagnostics.Process.Start("mailto:" + LinkLabel4.Text)
+        OpenLink("mailto:" + LinkLabel4.Text)
     End Sub
 
     Private Sub LinkLabel5_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
-        System.Diagnostics.Process.Start("mailto:" + LinkLabel5.Text)
+        OpenLink("mailto:" + LinkLabel5.Text)
     End Sub
 
     Private Sub ButRegister_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButRegister.Click
@@ -82,7 +82,16 @@ Partial Public Class FormAbout
         If found > 0 Then
             text &= "?batch=" & CStr(m_licence.GetBatchNumber)
         End If
-        System.Diagnostics.Process.Start(text)
+        OpenLink(text)
+    End Sub
+
+    Private Shared Sub OpenLink(ByVal link As String)
+        If System.IO.Path.DirectorySeparatorChar <> "\"c Then
+            ' Mono can't shell-execute a link: the desktop's opener does it.
+            System.Diagnostics.Process.Start("xdg-open", Chr(34) & link & Chr(34))
+        Else
+            System.Diagnostics.Process.Start(link)
+        End If
     End Sub
 
     Private Sub FillAbout()

@@ -54,7 +54,6 @@ Partial Public Class FormMain
         butRemoteAbortXP.Visible = True
         panConnectionToolbar.Visible = False
         lvwRemote.ContextMenu = mnuRemoteFiles
-        lvwRemote.LabelEdit = True
         cboRemoteDir.Items.Clear()
         StatusBarPanel2.Text = ResMan.GetString("ConnectedTo") & " " & connection.entryName
         If localDir <> "" Then
@@ -309,6 +308,9 @@ Partial Public Class FormMain
                         Else
                             Directory.CreateDirectory(de.fullpath)
                         End If
+                    ElseIf de.lSize > g_ftpConfig.warningFileSize * 1024 AndAlso MsgBox(de.filename & " (" & FormatBigNum(CLng(de.lSize / 1024 + 0.5)) & " " & ResMan.GetString("KB") & ")" & vbCrLf & _
+                            ResMan.GetString("LargeFileWarning"), MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.No Then
+                        ' A file larger than the Options' limit is skipped; the batch goes on.
                     ElseIf ReplaceAllowed(de, upload) Then
                         LogFtpOperation(ResMan.GetString(IIf(upload, "Uploading", "Downloading")) & " " & de.filename)
                         m_currentFileSize = de.lSize

@@ -184,7 +184,7 @@ Partial Public Class FormMain
         Me.lvwLocal.FullRowSelect = True
         Me.lvwLocal.HideSelection = False
         Me.lvwLocal.ImeMode = CType(resources.GetObject("lvwLocal.ImeMode"), System.Windows.Forms.ImeMode)
-        Me.lvwLocal.LabelEdit = True
+        Me.lvwLocal.LabelEdit = False
         Me.lvwLocal.LabelWrap = CType(resources.GetObject("lvwLocal.LabelWrap"), Boolean)
         Me.lvwLocal.Location = CType(resources.GetObject("lvwLocal.Location"), System.Drawing.Point)
         Me.lvwLocal.Name = "lvwLocal"
@@ -340,7 +340,7 @@ Partial Public Class FormMain
         Me.lvwRemote.FullRowSelect = True
         Me.lvwRemote.HideSelection = False
         Me.lvwRemote.ImeMode = CType(resources.GetObject("lvwRemote.ImeMode"), System.Windows.Forms.ImeMode)
-        Me.lvwRemote.LabelEdit = True
+        Me.lvwRemote.LabelEdit = False
         Me.lvwRemote.LabelWrap = CType(resources.GetObject("lvwRemote.LabelWrap"), Boolean)
         Me.lvwRemote.Location = CType(resources.GetObject("lvwRemote.Location"), System.Drawing.Point)
         Me.lvwRemote.Name = "lvwRemote"

@@ -97,6 +97,7 @@ Partial Public Class FormMain
         End If
         Dim lvwLocalItem As ListViewItem
         lvwLocalItem = lvwLocal.SelectedItems.Item(0)
+        lvwLocal.LabelEdit = True
         lvwLocalItem.BeginEdit()
     End Sub
 
@@ -150,6 +151,7 @@ Partial Public Class FormMain
         lvwLocalItem.Tag = dirent
 
         'Edit label
+        lvwLocal.LabelEdit = True
         lvwLocalItem.BeginEdit()
     End Sub
 
@@ -179,6 +181,7 @@ Partial Public Class FormMain
         Dim lvwRemoteItem As ListViewItem
         lvwRemoteItem = lvwRemote.SelectedItems.Item(0)
         lvwRemoteItem.Focused = True
+        lvwRemote.LabelEdit = True
         lvwRemoteItem.BeginEdit()
     End Sub
 
@@ -247,6 +250,7 @@ Partial Public Class FormMain
 
         'Edit label
         lvwRemoteItem.Focused = True
+        lvwRemote.LabelEdit = True
         lvwRemoteItem.BeginEdit()
 
     End Sub
@@ -403,6 +407,7 @@ restart:
         Try
             ' An empty list throws here, and then only focus is set.
             lvwRemote.Items.Item(0).Selected = True
+            lvwRemote.Items.Item(0).Focused = True
         Catch
         End Try
         lvwRemote.Focus()
@@ -410,6 +415,7 @@ restart:
     Private Sub GiveLocalFocus()
         Try
             lvwLocal.Items.Item(0).Selected = True
+            lvwLocal.Items.Item(0).Focused = True
         Catch
         End Try
         lvwLocal.Focus()

@@ -362,8 +362,6 @@ Partial Public Class FormMain
         panConnectionToolbar.Visible = True
 
         lvwRemote.ContextMenu = mnuConnections
-        ' Connections are not renamed in place (under Mono a cancelled edit breaks the list).
-        lvwRemote.LabelEdit = False
 
         CheckControlContext()
 
@@ -475,7 +473,7 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub mnuFileQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileQuit.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub mnuConnectionConnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuConnectionConnect.Click, butConConnectXP.Click

@@ -87,6 +87,8 @@ Partial Public Class FormMain
 
     Private Sub lvwLocal_AfterLabelEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) _
             Handles lvwLocal.AfterLabelEdit
+        ' Only the program starts an edit (Rename, F2, New dir), so that a click never does.
+        Me.lvwLocal.LabelEdit = False
         ' an item without text is a new directory the user has just named.
         ' Create it; if that fails, remove the item.
         Dim it As ListViewItem = Me.lvwLocal.Items(e.Item)
@@ -168,9 +170,8 @@ Partial Public Class FormMain
     Private Sub lvwRemote_AfterLabelEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) _
         Handles lvwRemote.AfterLabelEdit
         Dim i As Integer
-        ' Mono starts an edit on a click on the selected row; a double-click may list another
-        ' folder before that edit ends, so its row can be gone.
-        If e.Item >= Me.lvwRemote.Items.Count Then Return
+        ' As in lvwLocal_AfterLabelEdit, only the program starts an edit.
+        Me.lvwRemote.LabelEdit = False
         Dim lvit As ListViewItem = Me.lvwRemote.Items(e.Item)
         If e.Label = "" Or lvit.Text = e.Label Then
             ' wasn't renaming an existing file. Cancel edit.

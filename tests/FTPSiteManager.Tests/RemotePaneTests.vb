@@ -97,11 +97,14 @@ Public Class RemotePaneTests
         Using server As New FtpServer(), main As New MainWindow(server.Connection("Site"))
             server.Write("keep/x.txt", "x")
             main.Connect()
+            ' Only the program starts an edit in place: a click on a row never does.
+            Assert.False(Ui.Run(Function() main.Form.lvwRemote.LabelEdit))
             main.SelectRows(main.Form.lvwRemote, "keep")
             main.Run("mnuRemoteMkdir_Click", Nothing, EventArgs.Empty)
             Assert.True(Directory.Exists(Path.Combine(server.Root, "New Folder")))
             Dim row As Integer = Ui.Run(Function() main.Form.lvwRemote.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "New Folder").Index)
             main.Run("lvwRemote_AfterLabelEdit", main.Form.lvwRemote, New LabelEditEventArgs(row, "site"))
+            Assert.False(Ui.Run(Function() main.Form.lvwRemote.LabelEdit))
             Assert.Equal({"keep", "site"}, Directory.GetDirectories(server.Root).Select(Function(d) Path.GetFileName(d)).OrderBy(Function(d) d))
         End Using
     End Sub

@@ -33,6 +33,11 @@ Public Class TransferTests
         Ui.Run(Sub() main.Form.LmSystemCombo1.CurrentDir = Folder)
     End Function
 
+    ' The rows of a transfer log, as "file: error".
+    Private Shared Function LogRows(ByVal log As FormTransferLog) As String()
+        Return log.lvwLog.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & ": " & i.SubItems(1).Text).ToArray()
+    End Function
+
     Private Shared Function Drag(ByVal format As String, ByVal data As Object) As DragEventArgs
         Return New DragEventArgs(New DataObject(format, data), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
     End Function
@@ -158,12 +163,45 @@ Public Class TransferTests
                    Function(f)
                        If TypeOf f Is FormReplace Then Return Ui.Click(f, "Replace all")
                        If Not TypeOf f Is FormTransferLog Then Return False
-                       logged = CType(f, FormTransferLog).lvwLog.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & ": " & i.SubItems(1).Text).ToArray()
+                       logged = LogRows(CType(f, FormTransferLog))
                        Directory.Delete(blocker)
                        Return Ui.Click(f, "Retry all")
                    End Function)
             Assert.Equal({"page.bin: Code: 550 Message: Is a directory."}, logged)
             AssertSame(main.LocalRoot, server.Root, "ok.bin", "page.bin")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AFileOverTheWarningSizeIsAskedForAndLeftOutOnNo()
+        Using server As New FtpServer(), main As New MainWindow(server.Connection("Site"))
+            File.WriteAllBytes(main.LocalRoot & "big.bin", New Byte(2999) {})
+            File.WriteAllBytes(main.LocalRoot & "small.bin", New Byte(499) {})
+            main.Run("RefreshLocalFiles")
+            main.Connect()
+            g_ftpConfig.warningFileSize = 1
+            Dim asked As String = "big.bin (3 KB)" & vbCrLf & ResMan.GetString("LargeFileWarning")
+            Dim say As DialogResult
+            Dim answer As Func(Of Form, Boolean) = Function(f)
+                                                       If TypeOf f Is FormReplace Then Return Ui.Click(f, "Replace all")
+                                                       If Ui.MessageText(f) IsNot Nothing Then f.DialogResult = say
+                                                       Return Ui.MessageText(f) IsNot Nothing
+                                                   End Function
+            Dim names As Func(Of String, String()) = Function(folder) Directory.GetFiles(folder).Select(Function(f) Path.GetFileName(f)).ToArray()
+            For Each say In {DialogResult.No, DialogResult.Yes}
+                main.SelectRows(main.Form.lvwLocal, "big.bin", "small.bin")
+                Ui.Seen.Clear()
+                main.Answering(answer, "mnuLocalUpload_Click", Nothing, EventArgs.Empty)
+                Assert.Equal(asked, Ui.Seen.First())
+                Assert.Equal(If(say = DialogResult.No, {"small.bin"}, {"big.bin", "small.bin"}), names(server.Root).OrderBy(Function(n) n))
+            Next
+            Dim back As String = Folder(main, "back")
+            say = DialogResult.No
+            main.SelectRows(main.Form.lvwRemote, "big.bin", "small.bin")
+            Ui.Seen.Clear()
+            main.Answering(answer, "mnuRemoteDownload_Click", Nothing, EventArgs.Empty)
+            Assert.Equal({asked}, Ui.Seen)
+            Assert.Equal({"small.bin"}, names(back))
         End Using
     End Sub
 
@@ -201,18 +239,31 @@ Public Class TransferTests
             Environment.SetEnvironmentVariable("PATH", Path.GetDirectoryName(opener) & Path.PathSeparator & oldPath)
             Try
                 server.Write("remote.htm", "<p>remote</p>")
+                server.Write("removed.htm", "")
                 File.WriteAllText(main.LocalRoot & "local.htm", "<p>local</p>")
                 main.Run("RefreshLocalFiles")
                 main.Connect()
                 main.SelectRows(main.Form.lvwLocal, "local.htm")
-                main.SelectRows(main.Form.lvwRemote, "remote.htm")
                 main.Run("butLocalExecuteXP_Click", Nothing, EventArgs.Empty)
-                main.Run("butRemoteExecuteXP_Click", Nothing, EventArgs.Empty)
+                ' The remote file is opened from its menu, on the row that the listing selected.
+                main.Run("mnuRemoteFiles_Popup", Nothing, EventArgs.Empty)
+                Ui.Run(Sub() main.Form.mnuRemoteFiles.MenuItems(main.Form.mnuRemoteOpen.Index + 1).PerformClick())
                 WaitFor(Function() File.Exists(record) AndAlso File.ReadAllLines(record).Length = 2)
+                ' A file deleted since the listing: the refusal is logged and nothing is opened.
+                File.Delete(Path.Combine(server.Root, "removed.htm"))
+                main.SelectRows(main.Form.lvwRemote, "removed.htm")
+                Dim log As String() = Nothing
+                main.Answering(Function(f)
+                                   If TypeOf f Is FormTransferLog Then log = LogRows(CType(f, FormTransferLog))
+                                   Return False
+                               End Function, "butRemoteExecuteXP_Click", Nothing, EventArgs.Empty)
+                Assert.Equal({"removed.htm: Code: 550 Message: No such file or directory."}, log)
+                Thread.Sleep(1000)
             Finally
                 Environment.SetEnvironmentVariable("PATH", oldPath)
             End Try
             Dim opened As String() = File.ReadAllLines(record)
+            Assert.Equal(2, opened.Length)
             Assert.Equal(main.LocalRoot & "local.htm", opened(0))
             Assert.Equal("<p>remote</p>", File.ReadAllText(opened(1)))
             Assert.EndsWith("remote.htm", opened(1))
