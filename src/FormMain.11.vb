@@ -97,7 +97,7 @@ Partial Public Class FormMain
             If de.dType = DirEntryType.DET_DIRECTORY Then
                 lvwItem.SubItems.AddRange(New String() {"", ResMan.GetString("FileFolder"), de.sDate})
             Else
-                lvwItem.SubItems.AddRange(New String() {FormatBigNum(CLng(de.lSize / 1024 + 0.5)) & " " & ResMan.GetString("KB"), GetFileType(de.filename), de.sDate})
+                lvwItem.SubItems.AddRange(New String() {FormatSize(de.lSize), GetFileType(de.filename), de.sDate})
             End If
             lvwItem.Tag = de
         Next
@@ -308,7 +308,7 @@ Partial Public Class FormMain
                         Else
                             Directory.CreateDirectory(de.fullpath)
                         End If
-                    ElseIf de.lSize > g_ftpConfig.warningFileSize * 1024 AndAlso MsgBox(de.filename & " (" & FormatBigNum(CLng(de.lSize / 1024 + 0.5)) & " " & ResMan.GetString("KB") & ")" & vbCrLf & _
+                    ElseIf de.lSize > g_ftpConfig.warningFileSize * 1024 AndAlso MsgBox(de.filename & " (" & FormatSize(de.lSize) & ")" & vbCrLf & _
                             ResMan.GetString("LargeFileWarning"), MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.No Then
                         ' A file larger than the Options' limit is skipped; the batch goes on.
                     ElseIf ReplaceAllowed(de, upload) Then

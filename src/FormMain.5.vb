@@ -495,7 +495,7 @@ CONSTRUCTREGULARCOLLECTION:
                 ElseIf de.dType = DirEntryType.DET_FILE Then
                     ' Sizes are rounded to the nearest KB. 100 bytes shows as 1 KB and 1536 bytes
                     ' as 2 KB. An empty file shows 0 KB, because CLng rounds 0.5 to even.
-                    lvwItem.SubItems.Add(FormatBigNum(CLng(de.lSize / 1024 + 0.5)) & " " & ResMan.GetString("KB"))
+                    lvwItem.SubItems.Add(FormatSize(de.lSize))
                 End If
                 If de.dType = DirEntryType.DET_FILE Then
                     lvwItem.SubItems.Add(GetFileType(de.filename))

@@ -174,6 +174,11 @@ Module Globals
         Return (res)
     End Function
 
+    ' A file size as the lists show it, in whole KB.
+    Public Function FormatSize(ByVal size As Long) As String
+        Return FormatBigNum(CLng(size / 1024 + 0.5)) & " " & ResMan.GetString("KB")
+    End Function
+
     Public Function ValidatePort(ByVal port As String) As Boolean
         Dim p As Integer
         On Error GoTo invalid

@@ -184,8 +184,9 @@ Public Class TransferTests
             Dim say As DialogResult
             Dim answer As Func(Of Form, Boolean) = Function(f)
                                                        If TypeOf f Is FormReplace Then Return Ui.Click(f, "Replace all")
-                                                       If Ui.MessageText(f) IsNot Nothing Then f.DialogResult = say
-                                                       Return Ui.MessageText(f) IsNot Nothing
+                                                       If Ui.MessageText(f) Is Nothing Then Return False
+                                                       f.DialogResult = say
+                                                       Return True
                                                    End Function
             Dim names As Func(Of String, String()) = Function(folder) Directory.GetFiles(folder).Select(Function(f) Path.GetFileName(f)).ToArray()
             For Each say In {DialogResult.No, DialogResult.Yes}
