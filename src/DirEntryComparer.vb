@@ -163,7 +163,7 @@ Public Class DirEntryComparer
       Return CompareByFilename(de1, de2)
     End If
 
-    If li1.SubItems.Count < 2 Or li2.SubItems.Count < 2 Then
+    If li1.SubItems.Count < 3 Or li2.SubItems.Count < 3 Then
       Return 0
     Else
       ' The type comes from the text of the item's third column (index 2), not from the

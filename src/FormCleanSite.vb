@@ -142,14 +142,14 @@ Public Class FormCleanSite
 
     ''' <summary>
     ''' Enter and Escape go through the button handlers so blnOkPressed is set and OK still checks
-    ''' for a connection.
+    ''' for a connection. Enter on a focused button clicks that button.
     ''' </summary>
     Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = Keys.Escape Then
             butCancel_Click(Nothing, Nothing)
             Return True
         End If
-        If keyData = Keys.Enter Then
+        If keyData = Keys.Enter And Not TypeOf ActiveControl Is Button Then
             butOK_Click(Nothing, Nothing)
             Return True
         End If

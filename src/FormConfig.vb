@@ -19,6 +19,7 @@ Friend Class FormConfig
     Private Sub butOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles butOK.Click
         Dim nListItemCount As Integer
+        Dim maxFileSize As Long
         'Validate firewall events
         If Me.cboTypeFirewall.SelectedIndex > 0 Then
             If Me.txtFirewallAddress.Text = "" Then
@@ -31,6 +32,10 @@ Friend Class FormConfig
                 MsgBox(ResMan.GetString("FirewallUsernameEmpty"), MsgBoxStyle.Exclamation)
                 Exit Sub
             End If
+        End If
+        If Not Long.TryParse(Me.txtMaxFileSize.Text, maxFileSize) Then
+            MsgBox(ResMan.GetString("MaxFileSizeError"), MsgBoxStyle.Exclamation)
+            Exit Sub
         End If
         'Set binary-text radiobuttons
         If (Me.radBinary.Checked) Then
@@ -51,7 +56,7 @@ Friend Class FormConfig
         g_ftpConfig.firewallUsername = Me.txtUsername.Text
         g_ftpConfig.firewallPassword = Me.txtPassword.Text
         'Set warning file size events
-        g_ftpConfig.warningFileSize = CLng(Me.txtMaxFileSize.Text)
+        g_ftpConfig.warningFileSize = maxFileSize
         'Set confirm disconnect events
         If (Me.chkConfirmDisconnect.Checked) Then
             ' Stored as 1 or 0. The load code treats any nonzero value as checked.
@@ -161,14 +166,15 @@ Friend Class FormConfig
     End Sub
 
     ''' <summary>
-    ''' Enter always runs the OK logic and Escape the Cancel logic, even while a text box has focus.
+    ''' Enter runs the OK logic and Escape the Cancel logic, even while a text box has focus; Enter
+    ''' on a focused button clicks that button.
     ''' Both handlers ignore their arguments, so passing Nothing is enough.
     ''' </summary>
     Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = Keys.Escape Then
             butCancel_Click(Nothing, Nothing)
             Return True
-        ElseIf keyData = Keys.Enter Then
+        ElseIf keyData = Keys.Enter And Not TypeOf ActiveControl Is Button Then
             butOK_Click(Nothing, Nothing)
             Return True
         End If

@@ -159,6 +159,12 @@ Friend Class FormConnection
             Exit Sub
         End If
 
+        Dim keepAlive As Short
+        If chkKeepAlive.Checked = True And Not Short.TryParse(txtKeepAlive.Text, keepAlive) Then
+            MsgBox(ResMan.GetString("InvalidKeepAlive"), MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+
         m_connection.entryName = txtEntryName.Text
         m_connection.hostName = txtHost.Text
         ' This conversion only runs after ValidatePort has accepted the text.
@@ -181,7 +187,7 @@ Friend Class FormConnection
         End If
         m_connection.startPage = cboStartPage.Text
         If chkKeepAlive.Checked = True Then
-            m_connection.keepAlive = CType(txtKeepAlive.Text, Short)
+            m_connection.keepAlive = keepAlive
         Else
             m_connection.keepAlive = 0
         End If
@@ -280,11 +286,11 @@ Friend Class FormConnection
 
     Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
         ' Returning True marks the key as handled. Escape and Enter then go only through these
-        ' handlers, and validation runs on Enter.
+        ' handlers, and validation runs on Enter; Enter on a focused button clicks that button.
         If CType(keyData, Keys) = Keys.Escape Then
             butCancel_Click(Nothing, Nothing)
             Return True
-        ElseIf CType(keyData, Keys) = Keys.Enter Then
+        ElseIf CType(keyData, Keys) = Keys.Enter And Not TypeOf ActiveControl Is Button Then
             butOK_Click(Nothing, Nothing)
             Return True
 

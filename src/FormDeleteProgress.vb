@@ -21,7 +21,7 @@ Public Class FormDeleteProgress
 
     Public Property DeleteComplete() As Boolean
         Get
-            Return Visible
+            Return Not Visible
         End Get
         Set(ByVal Value As Boolean)
             ' Setting False leaves the form as it is.

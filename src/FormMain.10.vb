@@ -140,7 +140,10 @@ Partial Public Class FormMain
                 strConfirm = ResMan.GetString("ConfirmDeleteMultipleFiles")
             End If
             x = CInt(MsgBox(strConfirm, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, ""))
-            If x <> vbYes Then Exit Sub
+            If x <> vbYes Then
+                dlg.Dispose()
+                Exit Sub
+            End If
             ' The cutoff is one "yyyy-MM-dd HH:mm:ss" string, taking the date from one picker and
             ' the time from the other.
             DeleteRemoteFiles(Format(CType(dlg.dtDate.Value, Date), "yyyy-MM-dd") & " " & Format(CType(dlg.dtTime.Value, Date), "HH:mm:ss"))

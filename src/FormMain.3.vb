@@ -97,6 +97,7 @@ Partial Public Class FormMain
             ' "en-CA".
             FileClose(fileNum)
         Catch ex As Exception
+            FileClose(fileNum)
         End Try
 
         ' m_lang must be a valid culture name, because this call is outside the Try.

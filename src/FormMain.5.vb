@@ -123,7 +123,7 @@ Partial Public Class FormMain
     Private Sub Disconnect(ByVal confirm As Boolean, Optional ByVal force As Boolean = False)
         Dim yesno As MsgBoxResult
         ' force skips the busy check, the confirmation and the error boxes.
-        If Not force AndAlso AxXceedFtp1.CurrentState <> EXFState.XCPT_IDLE Then
+        If Not force AndAlso AxXceedFtp1.CurrentState <> EXFState.XCPT_IDLE AndAlso AxXceedFtp1.CurrentState <> EXFState.XCPT_NOTCONNECTED Then
             MsgBox(ResMan.GetString("FtpOperationInProgess"), MsgBoxStyle.Exclamation)
         Else
             If confirm = True And Not force Then
@@ -222,6 +222,7 @@ Partial Public Class FormMain
                 MyRegKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Folders", False)
 
                 commondesktop = CStr(MyRegKey.GetValue("Common Desktop") + "\")
+                MyRegKey.Close()
                 GetLocalFiles(colFiles, commondesktop, True)
             Catch
             End Try
@@ -432,11 +433,11 @@ Partial Public Class FormMain
                         Dim XX As New DirEntry
                         de = XX
                         de.dType = DirEntryType.DET_DRIVE
-                        de.filename = displayName
                         de.fullpath = drive
                         de.lSize = 0
                         de.sDate = ""
                         imgIdx = GetLocalBitmap(de, displayName, False)
+                        de.filename = displayName
                         lvwItem = lvwLocal.Items.Add(displayName)
                         lvwItem.ImageIndex = imgIdx
                         lvwItem.Tag = de

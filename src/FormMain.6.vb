@@ -47,7 +47,11 @@ Partial Public Class FormMain
             Select Case dirent.dType
                 Case DirEntryType.DET_FILE
                     file = New FileInfo(dirent.fullpath)
-                    file.Delete()
+                    Try
+                        file.Delete()
+                    Catch ex As Exception
+                        MsgBox(ResMan.GetString("DeleteFailed") & vbCrLf & ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Exclamation, "")
+                    End Try
                 Case DirEntryType.DET_DIRECTORY
                     Dim coll As New Collection
                     Dim de As DirEntry
@@ -66,7 +70,11 @@ Partial Public Class FormMain
                             End Try
                         Else
                             file = New FileInfo(de.fullpath)
-                            file.Delete()
+                            Try
+                                file.Delete()
+                            Catch ex As Exception
+                                MsgBox(ResMan.GetString("DeleteFailed") & vbCrLf & ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Exclamation, "")
+                            End Try
                         End If
                     Next
                     Try
@@ -371,6 +379,7 @@ restart:
                             Try
                                 LmSystemCombo1.CurrentDir = _retPath
                             Catch
+                                MsgBox(ResMan.GetString("ChrDirFailed"), vbExclamation, "")
                             End Try
                             Exit Sub
                         End If

@@ -80,7 +80,7 @@ Partial Public Class FormMain
         mnuRemoteSelectAll.Enabled = bConnected And Not bOperationInProgress
         mnuRemoteRefresh.Enabled = bConnected And Not bOperationInProgress
         mnuRemoteDelete.Enabled = bConnected And iRemoteSelected <> LMFTP_SELECTION_TYPE.NONE And Not bOperationInProgress
-        mnuRemoteRename.Enabled = bConnected And iRemoteSelected = LMFTP_SELECTION_TYPE.SINGLE_DIR Or iRemoteSelected = LMFTP_SELECTION_TYPE.SINGLE_FILE And Not bOperationInProgress
+        mnuRemoteRename.Enabled = bConnected And (iRemoteSelected = LMFTP_SELECTION_TYPE.SINGLE_DIR Or iRemoteSelected = LMFTP_SELECTION_TYPE.SINGLE_FILE) And Not bOperationInProgress
         mnuRemoteMkdir.Enabled = bConnected And Not bOperationInProgress
         ' Deleting older files follows the same rules as deleting.
         mnuRemoteDeleteOlder.Enabled = mnuRemoteDelete.Enabled
@@ -267,6 +267,7 @@ Partial Public Class FormMain
 
                 ' The imported connection is saved straight away so it is kept.
                 SaveConnections()
+                regKey.Close()
 
             End If
         End If
@@ -502,6 +503,7 @@ Partial Public Class FormMain
         frmAbout.m_Version = System.Windows.Forms.Application.ProductVersion
         frmAbout.m_ServicePack = "0"
         frmAbout.ShowDialog(Me)
+        frmAbout.Dispose()
     End Sub
 
     ''' <summary>

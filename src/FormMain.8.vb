@@ -314,14 +314,13 @@ Partial Public Class FormMain
     End Sub
 
     ''' <summary>
-    ''' Splits a second count into hours, minutes and seconds. CType to Integer rounds to nearest,
-    ''' so subtracting 0.5 first comes close to truncating. For example, 3700 s gives 1 h, then (100
-    ''' / 60 - 0.5) rounds to 1 min, leaving 40 s. Each part is clamped to 0..59. More than 59 hours
-    ''' returns hours = -1, which callers show as not available.
+    ''' Splits a second count into hours, minutes and seconds by integer division. For example,
+    ''' 3700 s gives 1 h, then 100 \ 60 gives 1 min, leaving 40 s. Each part is clamped to 0..59.
+    ''' More than 59 hours returns hours = -1, which callers show as not available.
     ''' </summary>
     Private Sub DistributeSeconds(ByVal nbSeconds As Integer, ByRef hours As Integer, ByRef minutes As Integer, ByRef seconds As Integer)
-        hours = CType((nbSeconds / 3600) - 0.5, Integer)
-        minutes = CType(((nbSeconds - (hours * 3600)) / 60) - 0.5, Integer)
+        hours = nbSeconds \ 3600
+        minutes = (nbSeconds - (hours * 3600)) \ 60
         seconds = nbSeconds - (hours * 3600) - (minutes * 60)
         If hours < 0 Then hours = 0
         If minutes < 0 Then minutes = 0
@@ -356,7 +355,7 @@ Partial Public Class FormMain
         End If
         m_frmProgress.lblCurrentBytes.Text = FormatBigNum(e.lBytesTransferred) & " / " & _
         FormatBigNum(m_currentFileSize) & "  (" & _
-        FormatBigNum(CType(e.lBytesTransferred / m_currentFileSize * 100, Integer)) & "%)"
+        FormatBigNum(If(m_currentFileSize = 0, 100, CType(e.lBytesTransferred / m_currentFileSize * 100, Integer))) & "%)"
         m_frmProgress.lblAllBytes.Text = FormatBigNum(m_totalTransfered + e.lBytesTransferred) & " / " _
         & FormatBigNum(m_frmProgress.pbAll.Maximum) & "  (" & _
         FormatBigNum(CType(((m_totalTransfered + e.lBytesTransferred) / m_frmProgress.pbAll.Maximum) * 100, Integer)) _
@@ -381,7 +380,7 @@ Partial Public Class FormMain
             Dim CurrentHours As Long
             ' average speed. Need to avoid divide by zero below.
             'see declaration of m_totalTransfered / m_currentFileSize
-            lngAvgSpeed = CLng((m_totalTransfered + m_frmProgress.pbCurrent.Value) / ((GetTickCount() - m_transferStart) / 1000))
+            lngAvgSpeed = CLng((m_totalTransfered + m_frmProgress.pbCurrent.Value) / (Math.Max(GetTickCount() - m_transferStart, 1) / 1000))
             ' At 1 B/s every remaining byte counts as one second. So 300,000 bytes left becomes
             ' about 83 hours, and DistributeSeconds reports it as not available.
             If lngAvgSpeed = 0 Then lngAvgSpeed = 1

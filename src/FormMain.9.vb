@@ -402,12 +402,15 @@ Partial Public Class FormMain
                 Return (ResMan.GetString("UnknownExtension").Replace("ZZZ", UCase(Mid(ext, 2))))
             Else
                 regType = CType(classKey.GetValue(Nothing), String)
+                classKey.Close()
                 If regType = Nothing Then
-                    Return (Mid((ResMan.GetString("UnknownExtension").Replace("ZZZ", UCase(ext))), 2))
+                    Return (ResMan.GetString("UnknownExtension").Replace("ZZZ", UCase(Mid(ext, 2))))
                 Else
                     typeKey = Registry.ClassesRoot.OpenSubKey(regType, False)
                     If Not typeKey Is Nothing Then
-                        Return (CType(typeKey.GetValue(Nothing), String))
+                        Using typeKey
+                            Return (CType(typeKey.GetValue(Nothing), String))
+                        End Using
                     End If
                 End If
             End If

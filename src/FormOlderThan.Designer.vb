@@ -127,7 +127,7 @@ Partial Public Class FormOlderThan
         Me.butOK.AccessibleName = resources.GetObject("butOK.AccessibleName")
         Me.butOK.Anchor = CType(resources.GetObject("butOK.Anchor"), System.Windows.Forms.AnchorStyles)
         Me.butOK.BackgroundImage = CType(resources.GetObject("butOK.BackgroundImage"), System.Drawing.Image)
-        Me.butOK.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.butOK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.butOK.Dock = CType(resources.GetObject("butOK.Dock"), System.Windows.Forms.DockStyle)
         Me.butOK.Enabled = CType(resources.GetObject("butOK.Enabled"), Boolean)
         Me.butOK.FlatStyle = CType(resources.GetObject("butOK.FlatStyle"), System.Windows.Forms.FlatStyle)

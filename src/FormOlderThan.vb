@@ -52,7 +52,7 @@ Partial Public Class FormOlderThan
 
     ''' <summary>
     ''' Returning True marks Enter and Escape as handled, so the base dialog key processing never
-    ''' sees them.
+    ''' sees them, except Enter on a focused button, which clicks that button.
     ''' </summary>
     Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
         Select Case keyData
@@ -60,6 +60,7 @@ Partial Public Class FormOlderThan
                 butCancel_Click(Nothing, Nothing)
                 Return True
             Case Keys.Enter
+                If TypeOf ActiveControl Is Button Then Return MyBase.ProcessDialogKey(keyData)
                 butOK_Click(Nothing, Nothing)
                 Return True
             Case Else

@@ -96,11 +96,14 @@ Public Class FormProgress
         lblFilename.Visible = False
 
         Dim sf As New StringFormat(StringFormatFlags.NoWrap)
+        Dim brush As New SolidBrush(lblFilename.ForeColor)
         sf.Trimming = StringTrimming.EllipsisPath
         e.Graphics.DrawString(lblFilename.Text, lblFilename.Font, _
-            New SolidBrush(lblFilename.ForeColor), _
+            brush, _
             New RectangleF(lblFilename.Left, lblFilename.Top, _
             lblFilename.Width, lblFilename.Height), sf)
+        brush.Dispose()
+        sf.Dispose()
     End Sub
 
 

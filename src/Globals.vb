@@ -194,7 +194,7 @@ invalid:
         Try
             For i = 1 To g_ftpConfig.colTextExt.Count
                 s = "." + g_ftpConfig.colTextExt.Item(i)
-                If Mid(filename, Len(filename) - Len(s) + 1) = s Then
+                If UCase(Right(filename, Len(s))) = UCase(s) Then
                     Return (CType(1, XceedFtpLib.EXFRepresentationType))
                 End If
             Next i

@@ -175,14 +175,14 @@ Public Class FormUploadSite
 
     ''' <summary>
     ''' Returning True stops the key here, so the CancelButton and AcceptButton do not also act on
-    ''' it.
+    ''' it. Enter on a focused button clicks that button.
     ''' </summary>
     Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = Keys.Escape Then
             ' The user pressed the ESC key
             butCancel_Click(Nothing, Nothing)
             Return True
-        ElseIf keyData = Keys.Enter Then
+        ElseIf keyData = Keys.Enter And Not TypeOf ActiveControl Is Button Then
             ' The user pressed the ENTER key
             butOK_Click(Nothing, Nothing)
             Return True

@@ -44,10 +44,13 @@ Public Class DialogTests
                                config.txtPassword.Text = "fw secret"
                                config.chkConfirmDisconnect.Checked = True
                                config.radOpenExecute.Checked = True
+                               config.txtMaxFileSize.Text = ""
+                               config.butOK.PerformClick()
+                               config.txtMaxFileSize.Text = "2048"
                                config.butOK.PerformClick()
                                Return True
                            End Function, "mnuToolsOptions_Click", Nothing, EventArgs.Empty)
-            Assert.Equal({"FormConfig", Ui.Seen(1), ResMan.GetString("FirewallEmptyError"), ResMan.GetString("FirewallPortError"), ResMan.GetString("FirewallUsernameEmpty")}, Ui.Seen)
+            Assert.Equal({"FormConfig", Ui.Seen(1), ResMan.GetString("FirewallEmptyError"), ResMan.GetString("FirewallPortError"), ResMan.GetString("FirewallUsernameEmpty"), ResMan.GetString("MaxFileSizeError")}, Ui.Seen)
             Dim saved As New FtpConfig()
             saved.Load()
             Assert.Equal(1, CInt(saved.defTransferMode))
@@ -56,6 +59,7 @@ Public Class DialogTests
             Assert.Equal({"proxy.example", "1080", "fw", "fw secret"}, {saved.firewallAddress, CStr(saved.firewallPort), saved.firewallUsername, saved.firewallPassword})
             Assert.Equal(1, saved.confirmDisconnect)
             Assert.Equal(1, saved.openOnLocalDblClick)
+            Assert.Equal(2048, saved.warningFileSize)
         End Using
     End Sub
 End Class

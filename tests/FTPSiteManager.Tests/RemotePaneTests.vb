@@ -165,17 +165,29 @@ Public Class RemotePaneTests
 
     <Fact>
     Public Sub ServerDroppingTheConnectionShowsItAndGoesBackToTheList()
-        Using server As New FtpServer(), main As New MainWindow(server.Connection("Site"))
-            main.Connect()
-            Dim process As Process = CType(Ui.Field(server, "m_process"), Process)
-            process.Kill()
-            process.WaitForExit()
-            Ui.Seen.Clear()
-            main.Run("mnuRemoteRefresh_Click", Nothing, EventArgs.Empty)
-            Assert.Equal("The connection to the server was lost.", Ui.Seen(0))
-            Assert.Equal({"Site"}, main.Rows(main.Form.lvwRemote))
-            Assert.Equal("Not connected", Ui.Run(Function() main.Form.StatusBarPanel2.Text))
-        End Using
+        ' A refresh finds the drop itself; a one-second keep-alive finds it before Disconnect.
+        For Each disconnect As Boolean In {False, True}
+            Using server As New FtpServer()
+                Dim site As FtpConnection = server.Connection("Site")
+                If disconnect Then site.keepAlive = 1
+                Using main As New MainWindow(site)
+                    main.Connect()
+                    Dim process As Process = CType(Ui.Field(server, "m_process"), Process)
+                    process.Kill()
+                    process.WaitForExit()
+                    For i As Integer = 1 To 100
+                        If Not disconnect OrElse Not Ui.Field(main.Form.AxXceedFtp1, "m_client").IsConnected Then Exit For
+                        Threading.Thread.Sleep(100)
+                    Next
+                    Ui.Seen.Clear()
+                    main.Run(If(disconnect, "butDisconnectXP_Click", "mnuRemoteRefresh_Click"), Nothing, EventArgs.Empty)
+                    Assert.Equal("The connection to the server was lost.", Ui.Seen(0))
+                    Assert.DoesNotContain(ResMan.GetString("FtpOperationInProgess"), Ui.Seen)
+                    Assert.Equal({"Site"}, main.Rows(main.Form.lvwRemote))
+                    Assert.Equal("Not connected", Ui.Run(Function() main.Form.StatusBarPanel2.Text))
+                End Using
+            End Using
+        Next
     End Sub
 
     <Fact>
@@ -185,6 +197,8 @@ Public Class RemotePaneTests
             main.Answering(Function(f)
                                    Dim c As FormConnection = TryCast(f, FormConnection)
                                    If c Is Nothing Then Return False
+                                   c.chkKeepAlive.Checked = True
+                                   c.txtKeepAlive.Text = ""
                                    For Each values As String() In {({"", "h", "21", "u"}), ({"SITE", "h", "21", "u"}), ({"New", "", "21", "u"}), ({"New", "h", "x", "u"}), ({"New", "h", "21", ""}), ({"New", "h", "21", "u"})}
                                        c.txtEntryName.Text = values(0)
                                        c.txtHost.Text = values(1)
@@ -192,11 +206,21 @@ Public Class RemotePaneTests
                                        c.txtUsername.Text = values(3)
                                        Ui.Click(c, "OK")
                                    Next
-                                   Return True
+                                   c.txtKeepAlive.Text = "30"
+                                   Return Ui.Click(c, "OK")
                                End Function, "mnuConnectionAdd_Click", Nothing, EventArgs.Empty)
-            Assert.Equal({"FormConnection", "Please enter a name for this connection.", "A connection with this name already exists.", "Please enter the host name of the FTP server.", "The port must be a number from 0 to 65535.", "Please enter a user name."}, Ui.Seen)
+            Assert.Equal({"FormConnection", "Please enter a name for this connection.", "A connection with this name already exists.", "Please enter the host name of the FTP server.", "The port must be a number from 0 to 65535.", "Please enter a user name.", ResMan.GetString("InvalidKeepAlive")}, Ui.Seen)
             Assert.Equal({"New", "Site"}, main.Rows(main.Form.lvwRemote))
             main.SelectRows(main.Form.lvwRemote, "New")
+            ' Enter on the focused Cancel button cancels.
+            main.Answering(Function(f)
+                                   Dim c As FormConnection = TryCast(f, FormConnection)
+                                   If c Is Nothing Then Return False
+                                   c.txtEntryName.Text = "Other"
+                                   c.ActiveControl = c.butCancel
+                                   Return CBool(Ui.Invoke(c, "ProcessDialogKey", Keys.Enter))
+                               End Function, "mnuConnectionProperties_Click", Nothing, EventArgs.Empty)
+            Assert.Equal({"New", "Site"}, main.Rows(main.Form.lvwRemote))
             main.Answering(Function(f)
                                    If Not TypeOf f Is FormConnection Then Return False
                                    CType(f, FormConnection).txtEntryName.Text = "Renamed"
@@ -208,6 +232,7 @@ Public Class RemotePaneTests
             Assert.Equal({"Renamed"}, main.Rows(main.Form.lvwRemote))
             Ui.Run(Sub() LoadConnections())
             Assert.Equal("Renamed", CType(g_connections(1), FtpConnection).entryName)
+            Assert.Equal(30, CInt(CType(g_connections(1), FtpConnection).keepAlive))
         End Using
     End Sub
 

@@ -97,18 +97,26 @@ Public Class TransferTests
         Using server As New FtpServer(), main As New MainWindow(server.Connection("Site"))
             File.WriteAllBytes(main.LocalRoot & "big.bin", New Byte(30000000) {})
             Fill(main.LocalRoot, "next.bin")
+            Directory.CreateDirectory(Path.Combine(server.Root, "dir"))
             main.Run("RefreshLocalFiles")
             main.Connect()
+            main.SelectRows(main.Form.lvwRemote, "dir")
             main.SelectRows(main.Form.lvwLocal, "big.bin", "next.bin")
             ' Mono leaves the mouse captured by the clicked button while its handler runs.
             Ui.Run(Sub() main.Form.butLocalUploadXP.Capture = True)
-            AddHandler main.Form.AxXceedFtp1.FileTransferStatus, Sub(s, e) If e.lBytesTransferred > 1000000 AndAlso Not main.Form.butLocalUploadXP.Capture Then main.Form.AbortFtpOperation(False)
+            Dim renameOffered As Boolean = True
+            AddHandler main.Form.AxXceedFtp1.FileTransferStatus, Sub(s, e)
+                                                                      renameOffered = main.Form.mnuRemoteRename.Enabled
+                                                                      If e.lBytesTransferred > 1000000 AndAlso Not main.Form.butLocalUploadXP.Capture Then main.Form.AbortFtpOperation(False)
+                                                                  End Sub
             Ui.Seen.Clear()
             main.Run("mnuLocalUpload_Click", Nothing, EventArgs.Empty)
             Assert.True(New FileInfo(Path.Combine(server.Root, "big.bin")).Length < 30000000)
             Assert.False(File.Exists(Path.Combine(server.Root, "next.bin")))
             Assert.Empty(Ui.Seen)
-            Assert.Equal({"big.bin"}, main.Rows(main.Form.lvwRemote))
+            ' The selected remote folder can't be renamed while the transfer runs.
+            Assert.False(renameOffered)
+            Assert.Equal({"big.bin", "dir"}, main.Rows(main.Form.lvwRemote))
         End Using
     End Sub
 
