@@ -106,6 +106,15 @@ Public NotInheritable Class Ui
         Return False
     End Function
 
+    ' Waits until done holds, for 30 seconds at the most.
+    Public Shared Sub WaitFor(ByVal done As Func(Of Boolean))
+        Dim deadline As Date = Now.AddSeconds(30)
+        Do Until done()
+            Assert.True(Now < deadline)
+            Thread.Sleep(100)
+        Loop
+    End Sub
+
     Public Shared Function Controls(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Controls(c)))
     End Function

@@ -175,10 +175,7 @@ Public Class RemotePaneTests
                     Dim process As Process = CType(Ui.Field(server, "m_process"), Process)
                     process.Kill()
                     process.WaitForExit()
-                    For i As Integer = 1 To 100
-                        If Not disconnect OrElse Not Ui.Field(main.Form.AxXceedFtp1, "m_client").IsConnected Then Exit For
-                        Threading.Thread.Sleep(100)
-                    Next
+                    If disconnect Then Ui.WaitFor(Function() Not Ui.Field(main.Form.AxXceedFtp1, "m_client").IsConnected)
                     Ui.Seen.Clear()
                     main.Run(If(disconnect, "butDisconnectXP_Click", "mnuRemoteRefresh_Click"), Nothing, EventArgs.Empty)
                     Assert.Equal("The connection to the server was lost.", Ui.Seen(0))

@@ -19,14 +19,6 @@ Public Class TransferTests
         Next
     End Sub
 
-    Private Shared Sub WaitFor(ByVal done As Func(Of Boolean))
-        Dim deadline As Date = Now.AddSeconds(30)
-        Do Until done()
-            Assert.True(Now < deadline)
-            Thread.Sleep(100)
-        Loop
-    End Sub
-
     Private Shared Function Folder(ByVal main As MainWindow, ByVal name As String) As String
         Folder = Path.Combine(main.LocalRoot, name) & Path.DirectorySeparatorChar
         Directory.CreateDirectory(Folder)
@@ -225,7 +217,7 @@ Public Class TransferTests
             main.SelectRows(main.Form.lvwLocal, "local.bin")
             For Each e As DragEventArgs In {Drag(DataFormats.FileDrop, {Path.Combine(outside, "dropped.bin"), Path.Combine(outside, "folder")}), Drag(DataFormats.Text, "DALSATIX.UPLOAD")}
                 main.Run("lvwRemote_DragDrop", main.Form.lvwRemote, e)
-                WaitFor(Function() Ui.Run(Function() Not main.Form.TimerRemoteDrop.Enabled AndAlso g_ftpOperationInProgress = 0))
+                Ui.WaitFor(Function() Ui.Run(Function() Not main.Form.TimerRemoteDrop.Enabled AndAlso g_ftpOperationInProgress = 0))
             Next
             AssertSame(outside, server.Root, "dropped.bin", "folder/inner.bin")
             AssertSame(main.LocalRoot, server.Root, "local.bin")
@@ -257,7 +249,7 @@ Public Class TransferTests
                 ' The remote file is opened from its menu, on the row that the listing selected.
                 main.Run("mnuRemoteFiles_Popup", Nothing, EventArgs.Empty)
                 Ui.Run(Sub() main.Form.mnuRemoteFiles.MenuItems(main.Form.mnuRemoteOpen.Index + 1).PerformClick())
-                WaitFor(Function() File.Exists(record) AndAlso File.ReadAllLines(record).Length = 2)
+                Ui.WaitFor(Function() File.Exists(record) AndAlso File.ReadAllLines(record).Length = 2)
                 ' A file deleted since the listing: the refusal is logged and nothing is opened.
                 File.Delete(Path.Combine(server.Root, "removed.htm"))
                 main.SelectRows(main.Form.lvwRemote, "removed.htm")
