@@ -9,6 +9,9 @@ Imports System.DirectoryServices
 Imports LMFTPUtilWRP
 Imports AxXceedFtpLib
 Imports XceedFtpLib
+Imports System.Math
+Imports System.Drawing.Color
+Imports System.Drawing
 
 Partial Public Class FormMain
 

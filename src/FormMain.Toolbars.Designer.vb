@@ -10,7 +10,7 @@ Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart2()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeToolbars()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(FormMain))
         '
         'MenuItem11

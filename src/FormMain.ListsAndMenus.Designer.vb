@@ -680,9 +680,9 @@ Partial Public Class FormMain
         Me.mnuToolsOptions.ShowShortcut = CType(resources.GetObject("mnuToolsOptions.ShowShortcut"), Boolean)
         Me.mnuToolsOptions.Text = resources.GetString("mnuToolsOptions.Text")
         Me.mnuToolsOptions.Visible = CType(resources.GetObject("mnuToolsOptions.Visible"), Boolean)
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
+        InitializeToolbars()
+        InitializeConnectionAndLocationBars()
+        InitializePanels()
     End Sub
 #End Region
 End Class

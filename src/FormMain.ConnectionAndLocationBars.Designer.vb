@@ -1,7 +1,7 @@
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart3()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeConnectionAndLocationBars()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(FormMain))
         '
         'butRemoteExecuteXP

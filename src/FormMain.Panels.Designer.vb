@@ -1,7 +1,7 @@
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart4()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializePanels()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(FormMain))
         Me.panLocalSubTop1.Enabled = CType(resources.GetObject("panLocalSubTop1.Enabled"), Boolean)
         Me.panLocalSubTop1.Font = CType(resources.GetObject("panLocalSubTop1.Font"), System.Drawing.Font)
