@@ -5,7 +5,6 @@ Imports Microsoft.Win32
 Imports System.IO
 Imports System.ComponentModel
 Imports System.Text
-Imports System.DirectoryServices
 
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form

@@ -565,7 +565,7 @@ restart:
         Try
             ' Any state other than not connected counts as connected, including operations in
             ' progress. If the control throws, the result is false.
-            CurrentlyConnected = Not (AxXceedFtp1.CurrentState = EXFState.fstNotConnected)
+            CurrentlyConnected = Not (AxXceedFtp1.CurrentState = EXFState.XCPT_NOTCONNECTED)
         Catch
             CurrentlyConnected = False
         End Try

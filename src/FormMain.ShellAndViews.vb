@@ -72,8 +72,8 @@ Partial Public Class FormMain
             ' Each step has its own Try so a failing abort or disconnect cannot stop the layout
             ' from being saved below.
             Try
-                If AxXceedFtp1.CurrentState <> EXFState.Disconnected And _
-                    AxXceedFtp1.CurrentState <> EXFState.Idle Then
+                If AxXceedFtp1.CurrentState <> EXFState.XCPT_NOTCONNECTED And _
+                    AxXceedFtp1.CurrentState <> EXFState.XCPT_IDLE Then
 
                     If AxXceedFtp1.CurrentState = EXFState.DataTransferActive _
                         Or AxXceedFtp1.CurrentState = EXFState.ListTransferActive Then
@@ -84,7 +84,7 @@ Partial Public Class FormMain
             Catch
             End Try
             Try
-                If AxXceedFtp1.CurrentState = EXFState.Idle Then
+                If AxXceedFtp1.CurrentState = EXFState.XCPT_IDLE Then
                     AxXceedFtp1.Disconnect()
                 End If
             Catch

@@ -1,8 +1,7 @@
 #Region "Imports"
 Imports System.Text
-Imports System.Data.SqlClient
 Imports System.Math
-Imports LMFTPUtilWRPLib
+Imports LMFTPUtilWRP
 Imports XceedFtpLib
 #End Region
 

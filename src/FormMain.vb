@@ -5,7 +5,6 @@ Imports System.Threading
 Imports LMSystemCombo
 Imports System.Globalization
 Imports System.Security.Principal
-Imports System.DirectoryServices
 Imports LMFTPUtilWRP
 Imports AxXceedFtpLib
 Imports XceedFtpLib

@@ -1,10 +1,9 @@
 Option Strict Off
 Option Explicit On 
 
-Imports System.Data.OleDb
 Imports System.Windows.Forms
 Imports System.IO
-Imports LMSYSTEMCOMBO
+Imports LMSystemCombo
 Public Class FormUploadSite
     Inherits System.Windows.Forms.Form
 
