@@ -63,12 +63,12 @@ Public Class DirEntryComparer
     de1 = CType(item1.Tag, Global.FTPSiteManager.Globals.DirEntry)
     de2 = CType(item2.Tag, Global.FTPSiteManager.Globals.DirEntry)
 
-    Dim ian As Long
+    Dim result As Long
 
-    ian = CompareFileVsFolder(de1, de2)
+    result = CompareFileVsFolder(de1, de2)
     ' A nonzero result here overrides the chosen column, so the column comparers only see
     ' entries of the same kind.
-    If Not ian = 0 Then Return CInt(ian)
+    If Not result = 0 Then Return CInt(result)
 
     Select Case m_sortOrder
       Case DirEntrySortOrder.S_NAME

@@ -15,7 +15,7 @@ Public Class FolderDialog
   ''' </summary>
   Private fDialog As New System.Windows.Forms.Design.FolderNameEditor.FolderBrowser()
 
-  Public Function j() As Object
+  Public Function DisplayDefaultDialog() As Object
 
     Return DisplayDialog("select the dir")
 

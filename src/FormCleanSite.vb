@@ -135,7 +135,7 @@ Public Class FormCleanSite
         HelpDlg()
     End Sub
 
-    Private Sub FormRegister_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles MyBase.HelpRequested
+    Private Sub FormCleanSite_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles MyBase.HelpRequested
         HelpDlg()
     End Sub
 

@@ -160,7 +160,7 @@ Friend Class FormConfig
         HelpDlg()
     End Sub
 
-    Private Sub FormRegister_HelpRequested(ByVal sender As Object, _
+    Private Sub FormConfig_HelpRequested(ByVal sender As Object, _
    ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles MyBase.HelpRequested
         HelpDlg()
     End Sub

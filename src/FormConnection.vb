@@ -99,10 +99,10 @@ Friend Class FormConnection
             End Try
         Next i
         cboProfile.Items.Clear()
-        Dim ConI As ConnectionPreset
+        Dim preset As ConnectionPreset
         For i = 1 To colPresets.Count
-            ConI = CType(colPresets(i), ConnectionPreset)
-            cboProfile.Items.Add(ConI.m_name)
+            preset = CType(colPresets(i), ConnectionPreset)
+            cboProfile.Items.Add(preset.m_name)
         Next i
     End Sub
 
@@ -264,11 +264,11 @@ Friend Class FormConnection
 
     Private Sub ButBrowse_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButBrowse.Click
         Dim sys As New LMFTPUtilWRP.CLMSystem
-        Dim pszbuf As String
-        sys.Browse(Me.Handle, pszbuf)
+        Dim folder As String
+        sys.Browse(Me.Handle, folder)
         ' An empty result leaves the current local folder unchanged.
-        If pszbuf <> "" Then
-            txtLocalDir.Text = pszbuf
+        If folder <> "" Then
+            txtLocalDir.Text = folder
         End If
     End Sub
 
@@ -280,7 +280,7 @@ Friend Class FormConnection
         HelpDlg()
     End Sub
 
-    Private Sub FormRegister_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles Me.HelpRequested
+    Private Sub FormConnection_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles Me.HelpRequested
         HelpDlg()
     End Sub
 

@@ -333,12 +333,12 @@ Partial Public Class FormMain
     ''' </summary>
     Public Function GetCommandLineArgs() As String()
         Dim arguments As String
-        Dim delimeter As String = "-"
+        Dim delimiter As String = "-"
         arguments = Command()
         Dim strArray() As String
         ' The whole command tail is split on "-", so any dash inside a path or value adds elements
         ' and the upload below will not start.
-        strArray = arguments.Split(delimeter.ToCharArray)
+        strArray = arguments.Split(delimiter.ToCharArray)
         Return strArray
     End Function
 
@@ -621,7 +621,7 @@ Partial Public Class FormMain
                 ' Enter acts as a double-click on the selected item.
                 lvwLocal_DoubleClick(sender, New EventArgs)
             Case Keys.Delete
-                mnuLocalDeleteXP_Click(sender, New EventArgs)
+                mnuLocalDelete_Click(sender, New EventArgs)
         End Select
     End Sub
 

@@ -12,7 +12,7 @@ Partial Public Class FormMain
 
 
 #Region "Local Menu"
-    Private Sub mnuLocalDeleteXP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLocalDelete.Click, butLocalDeleteXP.Click
+    Private Sub mnuLocalDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLocalDelete.Click, butLocalDeleteXP.Click
         'Retrieve filename and delete
         'The label includes no path information!
         If LocalSelection() = LMFTP_SELECTION_TYPE.NONE Then
@@ -371,13 +371,13 @@ restart:
                 ' A shortcut whose target is an existing folder opens that folder. Any other
                 ' shortcut falls through and is handled like a plain file.
                 If file.Extension = ".lnk" Then
-                    Dim _retPath As String
-                    m_util.LnkResolve(Handle, de.fullpath, _retPath)
-                    If _retPath <> "" Then
-                        Dim dirPath As DirectoryInfo = New DirectoryInfo(_retPath)
+                    Dim targetPath As String
+                    m_util.LnkResolve(Handle, de.fullpath, targetPath)
+                    If targetPath <> "" Then
+                        Dim dirPath As DirectoryInfo = New DirectoryInfo(targetPath)
                         If dirPath.Exists Then
                             Try
-                                LmSystemCombo1.CurrentDir = _retPath
+                                LmSystemCombo1.CurrentDir = targetPath
                             Catch
                                 MsgBox(ResMan.GetString("ChrDirFailed"), vbExclamation, "")
                             End Try

@@ -16,7 +16,7 @@ Partial Public Class FormMain
     Private Enum EXISTING_FILE_ACTIONS
         ASK = 0
         REPLACE_ALL = 1
-        SKIL_ALL = 2
+        SKIP_ALL = 2
     End Enum
 
     Private Enum IMAGE_INDEXES
@@ -155,7 +155,7 @@ Partial Public Class FormMain
     Private Sub TimerRemoteDrop_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimerRemoteDrop.Tick
         ' Disabled before uploading so a single drop is uploaded only once.
         TimerRemoteDrop.Enabled = False
-        RemoteUploadFiles(TimerRemoteDropColde)
+        RemoteUploadFiles(colRemoteDrop)
     End Sub
 
     Public Sub OpenHelp(ByVal topic As Int32)

@@ -322,7 +322,7 @@ Partial Public Class FormMain
         lvwRemote.LargeImageList = imgIconsLarge
 
     End Sub
-    Private Function GetLocalBitmap(ByVal de As DirEntry, ByRef displayName As String, ByVal remote As Boolean) As Integer
+    Private Function GetImageIndex(ByVal de As DirEntry, ByRef displayName As String, ByVal remote As Boolean) As Integer
         Dim hbitmap As Long
 
         Dim path As String
@@ -436,7 +436,7 @@ Partial Public Class FormMain
                         de.fullpath = drive
                         de.lSize = 0
                         de.sDate = ""
-                        imgIdx = GetLocalBitmap(de, displayName, False)
+                        imgIdx = GetImageIndex(de, displayName, False)
                         de.filename = displayName
                         lvwItem = lvwLocal.Items.Add(displayName)
                         lvwItem.ImageIndex = imgIdx
@@ -489,7 +489,7 @@ CONSTRUCTREGULARCOLLECTION:
             For i = 1 To colFiles.Count
 
                 de = colFiles(i)
-                imgIdx = GetLocalBitmap(de, displayName, False)
+                imgIdx = GetImageIndex(de, displayName, False)
                 lvwItem = New ListViewItem(displayName, imgIdx)
                 If de.dType = DirEntryType.DET_DIRECTORY Then
                     lvwItem.SubItems.Add("")

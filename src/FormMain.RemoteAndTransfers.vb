@@ -93,7 +93,7 @@ Partial Public Class FormMain
 
         GetRemoteFiles("", False)
         For Each de In colRemoteFiles
-            lvwItem = lvwRemote.Items.Add(de.filename, GetLocalBitmap(de, displayName, True))
+            lvwItem = lvwRemote.Items.Add(de.filename, GetImageIndex(de, displayName, True))
             If de.dType = DirEntryType.DET_DIRECTORY Then
                 lvwItem.SubItems.AddRange(New String() {"", ResMan.GetString("FileFolder"), de.sDate})
             Else
@@ -360,7 +360,7 @@ Partial Public Class FormMain
             Case FormReplace.REPLACE_ACTIONS.OVERWRITE_ALL
                 m_existingFileAction = EXISTING_FILE_ACTIONS.REPLACE_ALL
             Case FormReplace.REPLACE_ACTIONS.SKIP_ALL
-                m_existingFileAction = EXISTING_FILE_ACTIONS.SKIL_ALL
+                m_existingFileAction = EXISTING_FILE_ACTIONS.SKIP_ALL
             Case FormReplace.REPLACE_ACTIONS.CANCEL
                 m_abortBatch = True
         End Select

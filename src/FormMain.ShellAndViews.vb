@@ -217,17 +217,17 @@ Partial Public Class FormMain
         ToolTip.SetToolTip(butConDeleteXP, mnuConnectionRemove.Text)
     End Sub
 
-    Private Sub butConbutConPropertiesXP_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles butConPropertiesXP.MouseHover
+    Private Sub butConPropertiesXP_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles butConPropertiesXP.MouseHover
         ToolTip.SetToolTip(butConPropertiesXP, mnuConnectionProperties.Text)
     End Sub
 
     Private Sub LmSystemCombo1_SelectionChanged() Handles LmSystemCombo1.SelectionChanged
         ' Starts True so the first selection event after startup is skipped. Every later change
         ' refreshes the local list.
-        Static cmbStartupFixupDone As Boolean = True
+        Static skipStartupSelection As Boolean = True
 
-        If cmbStartupFixupDone Then
-            cmbStartupFixupDone = False
+        If skipStartupSelection Then
+            skipStartupSelection = False
             Exit Sub
         End If
         RefreshLocalFiles()
@@ -309,7 +309,7 @@ Partial Public Class FormMain
     ''' </summary>
     Private Sub PushRemoteDir()
         Dim i As Integer
-        Dim sTemp As String
+        Dim folder As String
 
         ' Set while the selection changes here, so cboRemoteDir_SelectedIndexChanged does not
         ' start another directory change.
@@ -317,22 +317,22 @@ Partial Public Class FormMain
 
         ' The path is normalized to forward slashes with a trailing slash, e.g. "\pub\www" becomes
         ' "/pub/www/", so equal folders compare equal.
-        sTemp = Replace(AxXceedFtp1.CurrentFolder, "\", "/")
-        If Mid(sTemp, Len(sTemp), 1) <> "/" Then
-            sTemp = sTemp & "/"
+        folder = Replace(AxXceedFtp1.CurrentFolder, "\", "/")
+        If Mid(folder, Len(folder), 1) <> "/" Then
+            folder = folder & "/"
         End If
         For i = 0 To cboRemoteDir.Items.Count - 1 Step 1
-            If cboRemoteDir.Items.Item(i) = sTemp Then
+            If cboRemoteDir.Items.Item(i) = folder Then
                 cboRemoteDir.SelectedIndex = i
                 m_inPushDir = False
                 Exit Sub
             End If
         Next i
 
-        cboRemoteDir.Items.Add(sTemp)
+        cboRemoteDir.Items.Add(folder)
         ' The new entry is searched for again, not taken as the last index, before it is selected.
         For i = 0 To cboRemoteDir.Items.Count - 1 Step 1
-            If cboRemoteDir.Items.Item(i) = sTemp Then
+            If cboRemoteDir.Items.Item(i) = folder Then
                 cboRemoteDir.SelectedIndex = i
                 m_inPushDir = False
                 Exit Sub

@@ -604,9 +604,9 @@ Partial Public Class FormMain
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             ' files dropped from outside the application.
             Dim fileCollection As Collection = CreateDirEntryCollectionFromFilenames(CType(e.Data.GetData(DataFormats.FileDrop), String()))
-            ' The files are handed over through TimerRemoteDropColde and the timer, so DragDrop
+            ' The files are handed over through colRemoteDrop and the timer, so DragDrop
             ' returns before the upload starts.
-            Me.TimerRemoteDropColde = fileCollection
+            Me.colRemoteDrop = fileCollection
             Me.TimerRemoteDrop.Enabled = True
         Else
             ' A drag from lvwLocal carries only the marker text, so the files are taken from the
@@ -618,7 +618,7 @@ Partial Public Class FormMain
                 Dim fileEn As DirEntry = CType(Me.lvwLocal.Items(CInt(selection.Item(i))).Tag, DirEntry)
                 co.Add(fileEn)
             Next
-            Me.TimerRemoteDropColde = co
+            Me.colRemoteDrop = co
             Me.TimerRemoteDrop.Enabled = True
         End If
     End Sub
@@ -638,7 +638,7 @@ Partial Public Class FormMain
 
 #End Region
 
-#Region " Dis connect button XP"
+#Region " Disconnect button XP"
     Private Sub butDisconnectXP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butDisconnectXP.Click
         Me.Disconnect(g_ftpConfig.confirmDisconnect <> 0, False)
     End Sub

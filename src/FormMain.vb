@@ -122,7 +122,7 @@ Partial Public Class FormMain
 
     Private Const NB_PERMANENT_ICONS As Integer = 4
 
-    Private TimerRemoteDropColde As Collection
+    Private colRemoteDrop As Collection
     Private colRemoteFiles As Collection
     Private relativeRemotePath As String
     Private relativeLocalPath As String

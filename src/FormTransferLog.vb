@@ -102,7 +102,7 @@ Partial Public Class FormTransferLog
 		Call HelpDlg()
 	End Sub
 
-	Private Sub FormTransfertLog_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles MyBase.HelpRequested
+	Private Sub FormTransferLog_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles MyBase.HelpRequested
 		Call HelpDlg()
 	End Sub
 End Class

@@ -30,7 +30,7 @@ Public Class LocalPaneTests
             main.Run("RefreshLocalFiles")
             main.SelectRows(main.Form.lvwLocal, "tree")
             Ui.Seen.Clear()
-            main.Run("mnuLocalDeleteXP_Click", Nothing, EventArgs.Empty)
+            main.Run("mnuLocalDelete_Click", Nothing, EventArgs.Empty)
             Assert.False(Directory.Exists(tree))
             Assert.Equal({"keep.txt"}, main.Rows(main.Form.lvwLocal))
             Assert.Single(Ui.Seen)
