@@ -46,9 +46,9 @@ Public Class DirEntryComparer
     End Get
     Set(ByVal Value As Boolean)
       If Value = True Then
-        m_reverse = CLng(-1)
+        m_reverse = -1
       Else
-        m_reverse = CLng(1)
+        m_reverse = 1
       End If
     End Set
   End Property
@@ -63,12 +63,12 @@ Public Class DirEntryComparer
     de1 = CType(item1.Tag, Global.FTPSiteManager.Globals.DirEntry)
     de2 = CType(item2.Tag, Global.FTPSiteManager.Globals.DirEntry)
 
-    Dim result As Long
+    Dim result As Integer
 
     result = CompareFileVsFolder(de1, de2)
     ' A nonzero result here overrides the chosen column, so the column comparers only see
     ' entries of the same kind.
-    If Not result = 0 Then Return CInt(result)
+    If Not result = 0 Then Return result
 
     Select Case m_sortOrder
       Case DirEntrySortOrder.S_NAME

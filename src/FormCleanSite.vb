@@ -67,7 +67,7 @@ Public Class FormCleanSite
     'Lists all the connection names in the combo
     Public Sub LoadConnections()
         Dim i As Integer
-        Dim connection As New FtpConnection
+        Dim connection As FtpConnection
         Dim strLastConnection As String
 
         For i = 1 To g_connections.Count

@@ -47,7 +47,7 @@ Friend Class FormConnection
     Public blnConnectPressed As Boolean
     Private m_frmmain As FormMain
 
-    Private m_ResMan As Object = New Resources.ResourceManager("FTPSiteManager.strings", Me.GetType().Assembly)
+    Private m_ResMan As New Resources.ResourceManager("FTPSiteManager.strings", Me.GetType().Assembly)
 
     Sub InitPresets()
 
@@ -121,7 +121,7 @@ Friend Class FormConnection
         End If
 
         Dim i As Integer
-        Dim v As Object
+        Dim v As String
         Dim intCount As Integer
         ' The comparison ignores case because both sides go through UCase.
         For i = 1 To g_connections.Count
@@ -287,10 +287,10 @@ Friend Class FormConnection
     Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
         ' Returning True marks the key as handled. Escape and Enter then go only through these
         ' handlers, and validation runs on Enter; Enter on a focused button clicks that button.
-        If CType(keyData, Keys) = Keys.Escape Then
+        If keyData = Keys.Escape Then
             butCancel_Click(Nothing, Nothing)
             Return True
-        ElseIf CType(keyData, Keys) = Keys.Enter And Not TypeOf ActiveControl Is Button Then
+        ElseIf keyData = Keys.Enter And Not TypeOf ActiveControl Is Button Then
             butOK_Click(Nothing, Nothing)
             Return True
 

@@ -32,10 +32,8 @@ Public Class FormDeleteProgress
     End Property
 
     Private Sub butAbort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butAbort.Click
-        Dim isAbort As Boolean = True
-
         ' The form hides only when the abort call returns True.
-        If m_frmMain.AbortFtpOperation(True) = isAbort Then
+        If m_frmMain.AbortFtpOperation(True) Then
             Me.Hide()
         End If
     End Sub

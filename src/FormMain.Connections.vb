@@ -19,13 +19,12 @@ Partial Public Class FormMain
         Dim bOperationInProgress As Boolean
         Dim iLocalSelected As LMFTP_SELECTION_TYPE
         Dim iRemoteSelected As LMFTP_SELECTION_TYPE
-        Dim bRequired As Boolean = True
 
         ' A connection object that no longer reports as connected is treated as dropped by the
         ' server, and the view goes back to the connection list.
         If Not (m_currentCon Is Nothing) And Not CurrentlyConnected() Then
             'close connection if disconnected by server 
-            If Me.InvokeRequired = bRequired Then
+            If Me.InvokeRequired Then
                 Me.Invoke(New MsgDisconnectedDelegate(AddressOf MsgBoxDisconnected))
             Else
                 MsgBoxDisconnected()
@@ -252,7 +251,7 @@ Partial Public Class FormMain
                 Catch
                 End Try
 
-                Dim szMsgWarning = ResMan.GetString("FtpCopyDirWarning")
+                Dim szMsgWarning As String = ResMan.GetString("FtpCopyDirWarning")
                 Try
                     ' A ProxyUnable value above 0 adds the proxy warning to the message.
                     If (CType(regKey.GetValue("ProxyUnable"), Integer) > 0) Then
@@ -260,7 +259,7 @@ Partial Public Class FormMain
                     End If
                 Catch
                 End Try
-                System.Windows.Forms.MessageBox.Show(Me, CType(szMsgWarning, String), "", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                System.Windows.Forms.MessageBox.Show(Me, szMsgWarning, "", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                 g_connections.Add(myconnection)
 
@@ -335,11 +334,9 @@ Partial Public Class FormMain
         Dim arguments As String
         Dim delimiter As String = "-"
         arguments = Command()
-        Dim strArray() As String
         ' The whole command tail is split on "-", so any dash inside a path or value adds elements
         ' and the upload below will not start.
-        strArray = arguments.Split(delimiter.ToCharArray)
-        Return strArray
+        Return arguments.Split(delimiter.ToCharArray)
     End Function
 
     '-------------------------------------------------------------------------------
@@ -447,7 +444,7 @@ Partial Public Class FormMain
 
         myreaction = MsgBox(ResMan.GetString("ConfirmDelCon"), MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "")
         If myreaction = MsgBoxResult.Yes Then
-            my_selection = CType(lvwRemote.SelectedItems(0), ListViewItem)
+            my_selection = lvwRemote.SelectedItems(0)
             my_selectedindex = my_selection.Index
             ' The entry is removed from g_connections and the list view at the same position so
             ' the two lists stay aligned for later index lookups.
@@ -610,9 +607,7 @@ Partial Public Class FormMain
     '-------------------------------------------------------------------------------
 
     Private Sub lvwLocal_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lvwLocal.KeyDown
-        Dim iKeyCode As Keys
-        iKeyCode = e.KeyCode
-        Select Case iKeyCode
+        Select Case e.KeyCode
             Case Keys.F2
                 mnuLocalRename_Click(Nothing, Nothing)
             Case Keys.F5

@@ -65,7 +65,7 @@ Partial Public Class FormMain
     Private m_currentFileSize As Long = 0 ' Used for the resume part of a download.
 
     ' bug fix 3230. The last directory we were in before a failed download attempt
-    Private m_failSafeTransferActive As Object = False
+    Private m_failSafeTransferActive As Boolean = False
     Private m_currentlyDownloading As String = ""
     Private m_currentlySkipping As Boolean = False
 

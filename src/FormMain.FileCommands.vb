@@ -206,7 +206,7 @@ Partial Public Class FormMain
         nKey = 1
         ' Uniqueness is checked only against the entries in the remote list, not against the
         ' server itself.
-        While 1
+        While True
             If nKey = 1 Then
                 newFolder = ResMan.GetString("NewFolder")
             Else
@@ -289,13 +289,9 @@ restart:
             de = colRemoteFiles.Item(i)
             If de.dType = DirEntryType.DET_DIRECTORY Then
                 relativeRemotePath = de.filename & "/"
-                Try
-                    ' Errors while listing subfolders get no retry prompt and go straight to the
-                    ' caller.
-                    GetRemoteFiles(folder & de.filename & "/", True)
-                Catch ex
-                    Throw ex
-                End Try
+                ' Errors while listing subfolders get no retry prompt and go straight to the
+                ' caller.
+                GetRemoteFiles(folder & de.filename & "/", True)
             End If
             i = i + 1
         End While

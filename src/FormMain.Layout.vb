@@ -120,7 +120,6 @@ Partial Public Class FormMain
     Private Sub mnuRemoteDeleteOlder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRemoteDeleteOlder.Click
         Dim dlg As FormOlderThan
         Dim strConfirm As String
-        Dim x As Int32
 
         ' With nothing selected the user is warned and the date dialog is never shown.
         If RemoteSelection() = LMFTP_SELECTION_TYPE.NONE Then
@@ -139,14 +138,13 @@ Partial Public Class FormMain
             Else
                 strConfirm = ResMan.GetString("ConfirmDeleteMultipleFiles")
             End If
-            x = CInt(MsgBox(strConfirm, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, ""))
-            If x <> vbYes Then
+            If MsgBox(strConfirm, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "") <> MsgBoxResult.Yes Then
                 dlg.Dispose()
                 Exit Sub
             End If
             ' The cutoff is one "yyyy-MM-dd HH:mm:ss" string, taking the date from one picker and
             ' the time from the other.
-            DeleteRemoteFiles(Format(CType(dlg.dtDate.Value, Date), "yyyy-MM-dd") & " " & Format(CType(dlg.dtTime.Value, Date), "HH:mm:ss"))
+            DeleteRemoteFiles(Format(dlg.dtDate.Value, "yyyy-MM-dd") & " " & Format(dlg.dtTime.Value, "HH:mm:ss"))
         End If
 
         dlg.Dispose()

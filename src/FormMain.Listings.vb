@@ -115,8 +115,6 @@ Partial Public Class FormMain
         If Not converted Is Nothing Then
             Return converted
         End If
-        If m_lang <> "EN" Then
-        End If
         Return englishMsg
     End Function
 
@@ -177,8 +175,6 @@ Partial Public Class FormMain
             ' Entries arrive through ListingFolderItem while this call runs and are added to
             ' colRemoteFiles.
             AxXceedFtp1.ListFolderContents(path)
-        Catch ex As Exception
-            Throw ex
         Finally
             ' Runs on failure too, so the operation counter is always released.
             FtpOperationInProgress = False
@@ -231,8 +227,7 @@ Partial Public Class FormMain
             ' Dir keeps one search state, so no other Dir search may start inside this loop.
             filename = Dir(path & "*.*", FileAttribute.Directory + FileAttribute.Normal + FileAttribute.Hidden)
             Do While filename <> ""
-                Dim XX As New DirEntry
-                de = XX
+                de = New DirEntry
                 If relativeLocalPath <> "" Then
                     de.filename = relativeLocalPath & "\" & filename
                 Else
@@ -248,7 +243,6 @@ Partial Public Class FormMain
                     de.sDate = Format(dirInfo.CreationTime, "yyyy-MM-dd HH:mm:ss")
                     ' Directory paths end in the separator, matching the form used for path above.
                     de.fullpath = de.fullpath & System.IO.Path.DirectorySeparatorChar
-                    dirInfo = Nothing
                 Else
                     de.dType = DirEntryType.DET_FILE
                     de.lSize = FileLen(path & filename)
@@ -430,8 +424,7 @@ Partial Public Class FormMain
                     drives = System.IO.Directory.GetLogicalDrives()
                     i = 0
                     For Each drive In drives
-                        Dim XX As New DirEntry
-                        de = XX
+                        de = New DirEntry
                         de.dType = DirEntryType.DET_DRIVE
                         de.fullpath = drive
                         de.lSize = 0
@@ -461,22 +454,19 @@ CONSTRUCTREGULARCOLLECTION:
             If GetLocalDirectory() = "<DESKTOP>" Then
                 lvwItem = lvwLocal.Items.Add(permanentDisplayNames(1))
                 lvwItem.ImageIndex = 1
-                Dim XX As New DirEntry
-                de = XX
+                de = New DirEntry
                 de.dType = DirEntryType.DET_MY_DOCUMENTS
                 de.filename = permanentDisplayNames(1)
                 de.fullpath = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & System.IO.Path.DirectorySeparatorChar
                 de.lSize = 0
                 upfolder = New System.IO.DirectoryInfo(de.fullpath)
                 de.sDate = Format(upfolder.CreationTime, "yyyy-MM-dd HH:mm:ss")
-                upfolder = Nothing
                 lvwItem.Tag = de
                 lvwItem.SubItems.Add("")
                 lvwItem.SubItems.Add(ResMan.GetString("SystemFolder"))
                 lvwItem = lvwLocal.Items.Add(permanentDisplayNames(2))
                 lvwItem.ImageIndex = 2
-                Dim YY As New DirEntry
-                de = YY
+                de = New DirEntry
                 de.dType = DirEntryType.DET_MY_COMPUTER
                 de.filename = permanentDisplayNames(2)
                 de.fullpath = ""
@@ -522,8 +512,7 @@ CONSTRUCTREGULARCOLLECTION:
         colFiles = New Collection
 
         For i = 0 To filenames.Length() - 1
-            Dim XX As New DirEntry
-            de = XX
+            de = New DirEntry
             ' Anything that is not an existing directory is treated as a file, so FileLen and
             ' FileDateTime throw for a missing path.
             If System.IO.Directory.Exists(filenames(i)) Then
@@ -533,7 +522,6 @@ CONSTRUCTREGULARCOLLECTION:
                 Dim fileinfo As System.IO.DirectoryInfo
                 fileinfo = New System.IO.DirectoryInfo(filenames(i))
                 de.sDate = Format(fileinfo.CreationTime, "yyyy-MM-dd HH:mm:ss")
-                fileinfo = Nothing
             Else
                 de.dType = DirEntryType.DET_FILE
                 de.fullpath = filenames(i)
@@ -561,13 +549,11 @@ CONSTRUCTREGULARCOLLECTION:
         End If
         colSelectedIndexes = CopySelectedIndexCollection(lvwLocal.SelectedIndices)
         colDir = New Collection
-        Dim X As Integer
-        Dim Y As Integer
-        For X = 1 To colSelectedIndexes.Count()
+        Dim i As Integer
+        For i = 1 To colSelectedIndexes.Count()
             ' The index collection is 1-based. Each value is a ListView index whose Tag holds the
             ' DirEntry.
-            Y = colSelectedIndexes.Item(X)
-            de = lvwLocal.Items(Y).Tag
+            de = lvwLocal.Items(CInt(colSelectedIndexes.Item(i))).Tag
             colDir.Add(de)
         Next
         RemoteUploadFiles(colDir)

@@ -17,7 +17,6 @@ Partial Public Class FormMain
     ''' </summary>
     Private Sub AxXceedFtp1_Disconnected(ByVal sender As Object, ByVal e As System.EventArgs) Handles AxXceedFtp1.Disconnected
 
-        Dim useInvoke As Boolean = True
         ' Nothing to clean up when no connection was recorded.
         If m_currentCon Is Nothing Then Exit Sub
 
@@ -32,7 +31,7 @@ Partial Public Class FormMain
             End If
             ' The event can arrive on a non-UI thread, so the message box is marshalled to the
             ' form's thread in that case.
-            If Me.InvokeRequired = useInvoke Then
+            If Me.InvokeRequired Then
                 Me.Invoke(New MsgDisconnectedDelegate(AddressOf MsgBoxDisconnected))
             Else
                 MsgBoxDisconnected()
@@ -382,12 +381,10 @@ Partial Public Class FormMain
         Dim classKey As RegistryKey
         Dim typeKey As RegistryKey
         Dim regType As String
-        Dim s As String
 
-        s = filename
         ' Only the text after the last dot counts, e.g. "a.tar.gz" gives ".gz". A name without a
         ' dot gets the generic "File" type.
-        tokens = s.Split(New [Char]() {"."c})
+        tokens = filename.Split(New [Char]() {"."c})
 
         If UBound(tokens) = 0 Then
             Return (ResMan.GetString("File"))
@@ -425,7 +422,6 @@ Partial Public Class FormMain
         Dim targetFile As String
         Dim lnkFile As FileInfo
         Dim di As DirectoryInfo
-        Dim ni As Object
 
         If de.fullpath = "" Then Exit Sub
 
@@ -444,12 +440,10 @@ Partial Public Class FormMain
             ' A folder target gets size 0, its creation time and a trailing backslash, matching
             ' the other folder entries.
             If di.Exists Then
-                ni = New DirectoryInfo(targetFile)
                 de.dType = DirEntryType.DET_DIRECTORY
                 de.lSize = 0
-                de.sDate = CType(Format(ni.CreationTime, "yyyy-MM-dd HH:mm:ss"), String)
+                de.sDate = Format(di.CreationTime, "yyyy-MM-dd HH:mm:ss")
                 de.fullpath = de.fullpath & Path.DirectorySeparatorChar
-                ni = Nothing
             Else
                 de.dType = DirEntryType.DET_FILE
                 de.lSize = FileLen(targetFile)

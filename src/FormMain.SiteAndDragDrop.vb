@@ -45,8 +45,6 @@ Partial Public Class FormMain
                 Me.mnuRemoteRefresh_Click(Nothing, Nothing)
             Case Keys.Enter
                 Me.lvwRemote_DoubleClick(sender, New System.EventArgs)
-            Case Keys.Return
-                Me.lvwRemote_DoubleClick(sender, New System.EventArgs)
             Case Keys.Delete
                 Me.mnuRemoteDelete_Click(sender, New System.EventArgs)
         End Select
@@ -416,11 +414,10 @@ Partial Public Class FormMain
     ByVal paramTime As String, ByVal fromCmdLine As Boolean)
         ' Uploads a whole web site. Modified files are recognized according to their
         ' last modification date.
-        Dim fOkPressed As Boolean = True
         Dim ConnectionEstablished As Boolean
         Dim dir() As String
         Dim dirs() As String
-        Dim lbound As Object
+        Dim fileCount As Integer
         Dim d As FormUploadSite = New FormUploadSite(Me, fromCmdLine)
         d.LoadConnections()
         ' With no saved connection the user is asked to add one. If there is still none, nothing
@@ -487,11 +484,11 @@ Partial Public Class FormMain
             ' folders give an array of 5, with the folders at indices 3 and 4.
             dirs = Directory.GetDirectories(d.txtSourceDir.Text)
             dir = Directory.GetFiles(d.txtSourceDir.Text)
-            lbound = dir.Length
+            fileCount = dir.Length
             ReDim Preserve dir(dir.Length + dirs.Length - 1)
-            dirs.CopyTo(dir, CType(lbound, Integer))
+            dirs.CopyTo(dir, fileCount)
             Dim colCurrent As Collection = CreateDirEntryCollectionFromFilenames(dir)
-            If Me.RemoteUploadFiles(colCurrent) = fOkPressed Then
+            If Me.RemoteUploadFiles(colCurrent) Then
                 MsgBox(ResMan.GetString("uploadSiteDone"), MsgBoxStyle.Information)
             End If
 
@@ -647,12 +644,11 @@ Partial Public Class FormMain
     Private Sub MsgBoxDisconnected()
         ' Handles the case when we are transfering files, progress form
         ' opened, and connection lost.
-        Dim fb As Boolean = True
-        Dim k As Object = Me
+        Dim owner As IWin32Window = Me
         ' While the progress form is showing, it owns the message box, so the message appears
         ' above it. m_frmProgress must already exist when this is called.
-        If m_frmProgress.Visible = fb Then k = Me.m_frmProgress
-        MessageBox.Show(CType(k, System.Windows.Forms.IWin32Window), _
+        If m_frmProgress.Visible Then owner = Me.m_frmProgress
+        MessageBox.Show(owner, _
                         ResMan.GetString("ConnectionLost"), "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
     End Sub
 #End Region

@@ -46,8 +46,6 @@ Public Class FormProgress
                 pbAll.Value = pbAll.Maximum
                 pbCurrent.Value = pbCurrent.Maximum
 
-                m_complete = True
-
                 'Should we close this window?
                 If chkCloseWhenDone.Checked = True Then
                     Me.Hide()
@@ -62,12 +60,12 @@ Public Class FormProgress
     End Property
 
     Private Sub butAbort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butAbort.Click
-        Dim my_userinput As Boolean = True
         ' Also reached from the close box. Once the transfer is complete, this only hides the
         ' window.
         If m_complete = True Then
             Me.Hide()
-        ElseIf m_frmMain.AbortFtpOperation(True) = my_userinput Then
+        Else
+            m_frmMain.AbortFtpOperation(True)
         End If
     End Sub
 

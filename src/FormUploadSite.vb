@@ -79,7 +79,7 @@ Public Class FormUploadSite
     End Sub
 
     Public Sub LoadConnections()
-        Dim conn As New FtpConnection
+        Dim conn As FtpConnection
         Dim j As Integer
         Dim lastConnection As String
 
@@ -134,12 +134,11 @@ Public Class FormUploadSite
 
     Private Sub butBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butBrowse.Click
         Dim form As FolderDialog
-        Dim result As DialogResult
 
         form = New FolderDialog
 
-        result = form.DisplayDialog("Select directory")
-        txtSourceDir.Text = (form.Path)
+        form.DisplayDialog("Select directory")
+        txtSourceDir.Text = form.Path
     End Sub
 
     Private Sub radByDateTime_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radByDateTime.CheckedChanged
