@@ -39,10 +39,9 @@ Friend Class FormConfig
         End If
         'Set binary-text radiobuttons
         If (Me.radBinary.Checked) Then
-            ' 0 means binary and 1 means text, as FormConfig_Load reads them back.
-            g_ftpConfig.defTransferMode = 0
+            g_ftpConfig.defTransferMode = XceedFtpLib.EXFRepresentationType.XRT_BINARY
         Else
-            g_ftpConfig.defTransferMode = 1
+            g_ftpConfig.defTransferMode = XceedFtpLib.EXFRepresentationType.XRT_TEXT
         End If
         'Set list of extensions
         g_ftpConfig.colTextExt = New Microsoft.VisualBasic.Collection
@@ -88,7 +87,7 @@ Friend Class FormConfig
         Dim nListItemCount As Integer
         
         'Set transfert type radiobuttons
-        If g_ftpConfig.defTransferMode = 0 Then
+        If g_ftpConfig.defTransferMode = XceedFtpLib.EXFRepresentationType.XRT_BINARY Then
             Me.radBinary.Checked = True
         Else
             Me.radText.Checked = True

@@ -230,7 +230,7 @@ Partial Public Class FormMain
                 myconnection.port = 21
                 myconnection.startPage = ""
                 myconnection.useFirewall = 0
-                g_ftpConfig.firewallType = 0
+                g_ftpConfig.firewallType = XceedFtpLib.EXFFirewallType.XFT_NONE
 
                 Try
                     g_ftpConfig.firewallAddress = CType(regKey.GetValue("ProxyServer"), String)
@@ -386,7 +386,7 @@ Partial Public Class FormMain
             ' The row is added only while the connection list is shown in the remote pane.
             If m_atRootRemote Then
                 lvItem = lvwRemote.Items.Add(myconnection.entryName)
-                lvItem.ImageIndex = 4
+                lvItem.ImageIndex = IMAGE_INDEXES.IMG_CONNECTION
                 lvItem.Selected = True
             End If
 

@@ -142,11 +142,11 @@ Partial Public Class FormMain
         End Try
         Dim lvwLocalItem As ListViewItem
         lvwLocalItem = lvwLocal.Items.Add(newFolder)
-        lvwLocalItem.ImageIndex = 3
+        lvwLocalItem.ImageIndex = IMAGE_INDEXES.IMG_FOLDER
         lvwLocalItem.SubItems.Add("")
         lvwLocalItem.SubItems.Add(ResMan.GetString("FileFolder"))
         ' The same text is stored in sDate, so the column and the DirEntry agree.
-        lvwLocalItem.SubItems.Add(Format(Now, "yyyy-MM-dd HH:mm:ss"))
+        lvwLocalItem.SubItems.Add(Format(Now, DATE_FORMAT))
         Dim dirent As DirEntry
         With dirent
             .dType = DirEntryType.DET_DIRECTORY
@@ -242,10 +242,10 @@ Partial Public Class FormMain
 
         Dim lvwRemoteItem As ListViewItem
         lvwRemoteItem = lvwRemote.Items.Add(newFolder)
-        lvwRemoteItem.ImageIndex = 3
+        lvwRemoteItem.ImageIndex = IMAGE_INDEXES.IMG_FOLDER
         lvwRemoteItem.SubItems.Add("")
         lvwRemoteItem.SubItems.Add(ResMan.GetString("FileFolder"))
-        lvwRemoteItem.SubItems.Add(Format(Now, "yyyy-MM-dd HH:mm:ss"))
+        lvwRemoteItem.SubItems.Add(Format(Now, DATE_FORMAT))
         dirent = New DirEntry
         With dirent
             .dType = DirEntryType.DET_DIRECTORY

@@ -195,7 +195,7 @@ Partial Public Class FormMain
             de.lSize = e.lFileSize
         End If
         ' The fixed-width format keeps dates sortable as text.
-        de.sDate = Format(e.dtDate, "yyyy-MM-dd HH:mm:ss")
+        de.sDate = Format(e.dtDate, DATE_FORMAT)
         colRemoteFiles.Add(de)
     End Sub
     Private Sub GetLocalFiles(ByRef colFiles As Collection, ByVal path As String, ByVal append As Boolean)
@@ -240,13 +240,13 @@ Partial Public Class FormMain
                     de.dType = DirEntryType.DET_DIRECTORY
                     de.lSize = 0
                     ' Folders show their creation time. Files show the date from FileDateTime.
-                    de.sDate = Format(dirInfo.CreationTime, "yyyy-MM-dd HH:mm:ss")
+                    de.sDate = Format(dirInfo.CreationTime, DATE_FORMAT)
                     ' Directory paths end in the separator, matching the form used for path above.
                     de.fullpath = de.fullpath & System.IO.Path.DirectorySeparatorChar
                 Else
                     de.dType = DirEntryType.DET_FILE
                     de.lSize = FileLen(path & filename)
-                    de.sDate = Format(FileDateTime(path & filename), "yyyy-MM-dd HH:mm:ss")
+                    de.sDate = Format(FileDateTime(path & filename), DATE_FORMAT)
                 End If
                 colFiles.Add(de)
                 filename = Dir()
@@ -332,16 +332,16 @@ Partial Public Class FormMain
 
         If de.dType = DirEntryType.DET_DESKTOP Then
             If Not remote Then displayName = de.filename
-            Return 0
+            Return IMAGE_INDEXES.IMG_DESKTOP
         ElseIf de.dType = DirEntryType.DET_MY_DOCUMENTS Then
             If Not remote Then displayName = de.filename
-            Return 1
+            Return IMAGE_INDEXES.IMG_MY_DOCUMENTS
         ElseIf de.dType = DirEntryType.DET_MY_COMPUTER Then
             If Not remote Then displayName = de.filename
-            Return 2
+            Return IMAGE_INDEXES.IMG_MY_COMPUTER
         ElseIf de.dType = DirEntryType.DET_DIRECTORY Then
             If Not remote Then displayName = de.filename
-            Return 3
+            Return IMAGE_INDEXES.IMG_FOLDER
         End If
 
         fileInfo = New System.IO.FileInfo(path)
@@ -453,19 +453,19 @@ CONSTRUCTREGULARCOLLECTION:
             ' items, using the fixed image indexes 1 and 2.
             If GetLocalDirectory() = "<DESKTOP>" Then
                 lvwItem = lvwLocal.Items.Add(permanentDisplayNames(1))
-                lvwItem.ImageIndex = 1
+                lvwItem.ImageIndex = IMAGE_INDEXES.IMG_MY_DOCUMENTS
                 de = New DirEntry
                 de.dType = DirEntryType.DET_MY_DOCUMENTS
                 de.filename = permanentDisplayNames(1)
                 de.fullpath = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & System.IO.Path.DirectorySeparatorChar
                 de.lSize = 0
                 upfolder = New System.IO.DirectoryInfo(de.fullpath)
-                de.sDate = Format(upfolder.CreationTime, "yyyy-MM-dd HH:mm:ss")
+                de.sDate = Format(upfolder.CreationTime, DATE_FORMAT)
                 lvwItem.Tag = de
                 lvwItem.SubItems.Add("")
                 lvwItem.SubItems.Add(ResMan.GetString("SystemFolder"))
                 lvwItem = lvwLocal.Items.Add(permanentDisplayNames(2))
-                lvwItem.ImageIndex = 2
+                lvwItem.ImageIndex = IMAGE_INDEXES.IMG_MY_COMPUTER
                 de = New DirEntry
                 de.dType = DirEntryType.DET_MY_COMPUTER
                 de.filename = permanentDisplayNames(2)
@@ -521,12 +521,12 @@ CONSTRUCTREGULARCOLLECTION:
                 de.lSize = 0
                 Dim fileinfo As System.IO.DirectoryInfo
                 fileinfo = New System.IO.DirectoryInfo(filenames(i))
-                de.sDate = Format(fileinfo.CreationTime, "yyyy-MM-dd HH:mm:ss")
+                de.sDate = Format(fileinfo.CreationTime, DATE_FORMAT)
             Else
                 de.dType = DirEntryType.DET_FILE
                 de.fullpath = filenames(i)
                 de.lSize = FileLen(filenames(i))
-                de.sDate = Format(FileDateTime(filenames(i)), "yyyy-MM-dd HH:mm:ss")
+                de.sDate = Format(FileDateTime(filenames(i)), DATE_FORMAT)
             End If
             ' filename holds only the last path segment, without a relative prefix.
             de.filename = System.IO.Path.GetFileName(filenames(i))

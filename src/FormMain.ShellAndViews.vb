@@ -442,12 +442,12 @@ Partial Public Class FormMain
             If di.Exists Then
                 de.dType = DirEntryType.DET_DIRECTORY
                 de.lSize = 0
-                de.sDate = Format(di.CreationTime, "yyyy-MM-dd HH:mm:ss")
+                de.sDate = Format(di.CreationTime, DATE_FORMAT)
                 de.fullpath = de.fullpath & Path.DirectorySeparatorChar
             Else
                 de.dType = DirEntryType.DET_FILE
                 de.lSize = FileLen(targetFile)
-                de.sDate = Format(FileDateTime(targetFile), "yyyy-MM-dd HH:mm:ss")
+                de.sDate = Format(FileDateTime(targetFile), DATE_FORMAT)
             End If
         End If
     End Sub

@@ -195,7 +195,7 @@ invalid:
             For i = 1 To g_ftpConfig.colTextExt.Count
                 s = "." + g_ftpConfig.colTextExt.Item(i)
                 If UCase(Right(filename, Len(s))) = UCase(s) Then
-                    Return (CType(1, XceedFtpLib.EXFRepresentationType))
+                    Return XceedFtpLib.EXFRepresentationType.XRT_TEXT
                 End If
             Next i
         Catch
