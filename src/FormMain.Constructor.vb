@@ -6,9 +6,6 @@ Imports LMFTPUtilWRP
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
-#End Region
-
 
 #Region " Member Variables "
 
@@ -53,8 +50,11 @@ Partial Public Class FormMain
 
     Private m_abortBatch As Boolean = False ' Used to interrupt a batch download/upload if flowControl is hit
     Private m_atRootRemote As Boolean = True
+    'file date used when uploading a web site using date.
     Private m_siteUploadDate As String = ""
+    'total bytes transfered so far. Used only when uploading/downloading a whole directory (web site)
     Private m_totalTransfered As Long = 0
+    'when uploading a web site, should we check each folder for a start page ?
     Private m_checkForStartPage As Boolean = False
 
     ' Language code for localization, eg: en-CA, fr-FR.
@@ -62,6 +62,7 @@ Partial Public Class FormMain
 
     Private m_inPushDir As Boolean = False  ' Flags whether or not a local directory has been pushed
 
+    'current file size in bytes
     Private m_currentFileSize As Long = 0 ' Used for the resume part of a download.
 
     ' bug fix 3230. The last directory we were in before a failed download attempt

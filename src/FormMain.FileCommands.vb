@@ -5,11 +5,6 @@ Imports System.Text
 
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
-#Region "Variables"
-    'Actual remote path, relative to the connection start (consider a premounted alias, only the relative path will be stored here)
-
-#End Region
-
 
 #Region "Local Menu"
     Private Sub mnuLocalDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLocalDelete.Click, butLocalDeleteXP.Click

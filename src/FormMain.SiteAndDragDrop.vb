@@ -9,33 +9,6 @@ Imports System.Threading
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
-#Region "Declarations"
-    'for drag and drop, pending Timer
-#End Region
-
-
-    'current connection. used to decide if we're connected to a ftp server.
-
-    'file date used when uploading a web site using date.
-
-    'date the current ftp transfer was started. Used to calculate transfer speed.
-
-    'last time the progress form was updated with transfer speed and estimated time. Used
-    'to ensure the progresse form is not refreshed too often in order not to slow down tranfers.
-
-    'current progress form
-
-    'total bytes transfered so far. Used only when uploading/downloading a whole directory (web site)
-
-    'when uploading a web site, should we check each folder for a start page ?
-
-    'current file size in bytes
-
-    ' cultureInfo object
-
-#Region " Windows Form Designer generated code "
-#End Region
-
 #Region "EventHandlers"
     Private Sub lvwRemote_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lvwRemote.KeyDown
         Select Case e.KeyCode

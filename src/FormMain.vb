@@ -122,18 +122,25 @@ Partial Public Class FormMain
 
     Private Const NB_PERMANENT_ICONS As Integer = 4
 
+    'for drag and drop, pending Timer
     Private colRemoteDrop As Collection
     Private colRemoteFiles As Collection
+    'Actual remote path, relative to the connection start (consider a premounted alias, only the relative path will be stored here)
     Private relativeRemotePath As String
     Private relativeLocalPath As String
+    'current connection. used to decide if we're connected to a ftp server.
     Private m_currentCon As FtpConnection
 
+    'date the current ftp transfer was started. Used to calculate transfer speed.
     ''' <summary>
     ''' These counters are Long (64-bit), so byte counts and sizes above 2 GB fit without
     ''' overflowing as an Integer would.
     ''' </summary>
     Private m_transferStart As Long
+    'last time the progress form was updated with transfer speed and estimated time. Used
+    'to ensure the progresse form is not refreshed too often in order not to slow down tranfers.
     Private m_lastUpdate As Long
+    'current progress form
     Private m_frmProgress As FormProgress
     Private m_frmDeleteProgress As FormDeleteProgress
 
@@ -141,6 +148,7 @@ Partial Public Class FormMain
     Private m_lastGoodRemoteDir As String
     Private m_panLocalRatio As Integer
     Private m_existingFileAction As EXISTING_FILE_ACTIONS
+    ' cultureInfo object
     Private m_cultureInfo As CultureInfo
 
 End Class
